@@ -1,0 +1,185 @@
+Module Pasien_Baru_Module
+    Public Sub ThisLoadPasienBaru(ByVal ThisGrid As DataGridView, ByVal ThisSerach As Object, ByVal Frm As Form)
+
+        Dim ThisUrl As New Uri("http://" & ThisServer & "/AppPuskesmasli/pasien.php?aksi=view")
+        Frm.Cursor = Cursors.WaitCursor
+        Try
+            CreateItemData.Clear()
+            CreateItemData.Add("page", ThisNumberPage)
+            CreateItemData.Add("name", ThisSerach.Text.Trim)
+            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
+
+            Dim ue = ObjData
+            Dim que As New BindingSource
+            que.DataSource = ue
+
+            ThisGrid.DataSource = que
+            CreateHeader(ThisGrid, 21, _
+                         "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
+                         "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
+            ThisHiddenColumn(ThisGrid, 22)
+            ThisHiddenColumn(ThisGrid, 23)
+            ThisHiddenColumn(ThisGrid, 24)
+            ThisHiddenColumn(ThisGrid, 25)
+            ThisHiddenColumn(ThisGrid, 26)
+            ThisHiddenColumn(ThisGrid, 27)
+            ThisHiddenColumn(ThisGrid, 28)
+            ThisHiddenColumn(ThisGrid, 29)
+            ThisHiddenColumn(ThisGrid, 30)
+            ThisHiddenColumn(ThisGrid, 31)
+            Frm.Cursor = Cursors.Default
+        Catch ex As Exception
+            Frm.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Sistem Informasi Manajemen Puskesmas", _
+                            MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+
+    End Sub
+    Public Sub ThisLoadPasien(ByVal ThisGrid As DataGridView, ByVal ThisSerach As Object, ByVal Frm As Form)
+
+        Dim ThisUrl As New Uri("http://" & ThisServer & "/AppPuskesmasli/pasien.php?aksi=viewpasienhistori")
+        Frm.Cursor = Cursors.WaitCursor
+        Try
+            CreateItemData.Clear()
+            CreateItemData.Add("name", ThisSerach.Text.Trim)
+            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
+
+            Dim ue = ObjData
+            Dim que As New BindingSource
+            que.DataSource = ue
+
+            ThisGrid.DataSource = que
+            CreateHeader(ThisGrid, 21, _
+                         "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
+                         "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
+            ThisHiddenColumn(ThisGrid, 22)
+            ThisHiddenColumn(ThisGrid, 23)
+            ThisHiddenColumn(ThisGrid, 24)
+            ThisHiddenColumn(ThisGrid, 25)
+            ThisHiddenColumn(ThisGrid, 26)
+            ThisHiddenColumn(ThisGrid, 27)
+            ThisHiddenColumn(ThisGrid, 28)
+            ThisHiddenColumn(ThisGrid, 29)
+            ThisHiddenColumn(ThisGrid, 30)
+            ThisHiddenColumn(ThisGrid, 31)
+            Frm.Cursor = Cursors.Default
+        Catch ex As Exception
+            Frm.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Sistem Informasi Manajemen Puskesmas", _
+                            MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+
+    End Sub
+    Public Sub ThisLoadPasienPerpoli(ByVal ThisGrid As DataGridView, ByVal Frm As Form)
+
+        Dim ThisUrl As New Uri("http://" & ThisServer & "/AppPuskesmasli/pasien.php?aksi=viewperpoli")
+        Frm.Cursor = Cursors.WaitCursor
+        Try
+
+            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
+
+            Dim ue = ObjData
+            Dim que As New BindingSource
+            que.DataSource = ue
+
+            ThisGrid.DataSource = que
+            CreateHeader(ThisGrid, 21, _
+                         "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
+                         "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
+            ThisHiddenColumn(ThisGrid, 22)
+            ThisHiddenColumn(ThisGrid, 23)
+            ThisHiddenColumn(ThisGrid, 24)
+            ThisHiddenColumn(ThisGrid, 25)
+            ThisHiddenColumn(ThisGrid, 26)
+            ThisHiddenColumn(ThisGrid, 27)
+            ThisHiddenColumn(ThisGrid, 28)
+            ThisHiddenColumn(ThisGrid, 29)
+            ThisHiddenColumn(ThisGrid, 30)
+            ThisHiddenColumn(ThisGrid, 31)
+            Frm.Cursor = Cursors.Default
+        Catch ex As Exception
+            Frm.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Sistem Informasi Manajemen Puskesmas", _
+                            MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+
+    End Sub
+    Public Sub ThisLoadPasienFilter(ByVal ThisGrid As DataGridView, ByVal Frm As Form)
+
+        Dim ThisUrl As New Uri("http://" & ThisServer & "/AppPuskesmasli/pasien.php?aksi=filterdata")
+        Frm.Cursor = Cursors.WaitCursor
+        Try
+
+            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
+
+            Dim ue = ObjData
+            Dim que As New BindingSource
+            que.DataSource = ue
+
+            ThisGrid.DataSource = que
+            CreateHeader(ThisGrid, 21, _
+                         "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
+                         "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
+            ThisHiddenColumn(ThisGrid, 22)
+            ThisHiddenColumn(ThisGrid, 23)
+            ThisHiddenColumn(ThisGrid, 24)
+            ThisHiddenColumn(ThisGrid, 25)
+            ThisHiddenColumn(ThisGrid, 26)
+            ThisHiddenColumn(ThisGrid, 27)
+            ThisHiddenColumn(ThisGrid, 28)
+            ThisHiddenColumn(ThisGrid, 29)
+            ThisHiddenColumn(ThisGrid, 30)
+            ThisHiddenColumn(ThisGrid, 31)
+            Frm.Cursor = Cursors.Default
+        Catch ex As Exception
+            Frm.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Sistem Informasi Manajemen Puskesmas", _
+                            MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+
+    End Sub
+    Public Sub ThisLoadPasienFilterPasienLama(ByVal ThisGrid As DataGridView, ByVal Frm As Form)
+
+        Dim ThisUrl As New Uri("http://" & ThisServer & "/AppPuskesmasli/pasien.php?aksi=filterdatapasienlama")
+        Frm.Cursor = Cursors.WaitCursor
+        Try
+
+            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
+
+            Dim ue = ObjData
+            Dim que As New BindingSource
+            que.DataSource = ue
+
+            ThisGrid.DataSource = que
+            CreateHeader(ThisGrid, 21, _
+                         "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
+                         "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
+            ThisHiddenColumn(ThisGrid, 22)
+            ThisHiddenColumn(ThisGrid, 23)
+            ThisHiddenColumn(ThisGrid, 24)
+            ThisHiddenColumn(ThisGrid, 25)
+            ThisHiddenColumn(ThisGrid, 26)
+            ThisHiddenColumn(ThisGrid, 27)
+            ThisHiddenColumn(ThisGrid, 28)
+            ThisHiddenColumn(ThisGrid, 29)
+            ThisHiddenColumn(ThisGrid, 30)
+            ThisHiddenColumn(ThisGrid, 31)
+            Frm.Cursor = Cursors.Default
+        Catch ex As Exception
+            Frm.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Sistem Informasi Manajemen Puskesmas", _
+                            MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+
+    End Sub
+End Module

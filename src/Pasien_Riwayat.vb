@@ -1,0 +1,22 @@
+Imports GALVETEC.Dorrezo_Module_CRUD
+Imports GALVETEC.Dorrezo_Login
+
+Public Class Pasien_Riwayat
+    Private Sub btnCetak_Click(sender As Object, e As EventArgs) Handles btnCetak.Click
+        Try
+            ' Column 1 of the current row; with no current cell this throws, reaching the
+            ' select-a-row message.
+            Dim _NOMOR_INDEK As String = ThisGridView.Item(1, ThisGridView.CurrentCell.RowIndex).Value
+            ' Cleared so entries from earlier uses do not remain beside nomor.
+            CreateItemData.Clear()
+            CreateItemData.Add("nomor", _NOMOR_INDEK)
+            Dim ThisSubMenu As Pasien_Preview_Popup = My.Forms.Pasien_Preview_Popup
+
+            Dorrezo_All_Pelaporan.ThisLoadPelaporan(ThisSubMenu.ThisPreview, "http://" & ThisServer & "/AppPuskesmasli/karturawatjalan.php?aksi=riwayatpasien", Me)
+            ThisSubMenu.ShowDialog()
+            ThisSubMenu = Nothing
+        Catch ex As Exception
+            MsgBox("Pilih data dulu", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,217 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Penyakit_Popup
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Penyakit_Popup))
+        Me.TKODE = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.TJENISPENYAKIT = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.btnSave = New System.Windows.Forms.ToolStripButton()
+        Me.btnCari = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.TCIRI = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.TNAMA = New System.Windows.Forms.TextBox()
+        Me.TKETERANGAN = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.ToolStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'TKODE
+        '
+        Me.TKODE.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TKODE.Location = New System.Drawing.Point(101, 6)
+        Me.TKODE.Name = "TKODE"
+        Me.TKODE.Size = New System.Drawing.Size(448, 23)
+        Me.TKODE.TabIndex = 0
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label3.Location = New System.Drawing.Point(15, 67)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(80, 15)
+        Me.Label3.TabIndex = 88
+        Me.Label3.Text = "Jenis Penyakit"
+        '
+        'TJENISPENYAKIT
+        '
+        Me.TJENISPENYAKIT.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TJENISPENYAKIT.Location = New System.Drawing.Point(101, 64)
+        Me.TJENISPENYAKIT.Multiline = True
+        Me.TJENISPENYAKIT.Name = "TJENISPENYAKIT"
+        Me.TJENISPENYAKIT.ReadOnly = True
+        Me.TJENISPENYAKIT.Size = New System.Drawing.Size(325, 56)
+        Me.TJENISPENYAKIT.TabIndex = 2
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label2.Location = New System.Drawing.Point(49, 129)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(46, 15)
+        Me.Label2.TabIndex = 87
+        Me.Label2.Text = "Ciri-ciri"
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.BackgroundImage = CType(resources.GetObject("ToolStrip1.BackgroundImage"), System.Drawing.Image)
+        Me.ToolStrip1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnSave})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 379)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Padding = New System.Windows.Forms.Padding(2)
+        Me.ToolStrip1.Size = New System.Drawing.Size(561, 35)
+        Me.ToolStrip1.TabIndex = 85
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'btnSave
+        '
+        Me.btnSave.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
+        Me.btnSave.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnSave.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(75, 28)
+        Me.btnSave.Text = "Simpan"
+        Me.btnSave.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnSave.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        '
+        'btnCari
+        '
+        Me.btnCari.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.btnCari.Image = CType(resources.GetObject("btnCari.Image"), System.Drawing.Image)
+        Me.btnCari.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnCari.Location = New System.Drawing.Point(432, 64)
+        Me.btnCari.Name = "btnCari"
+        Me.btnCari.Size = New System.Drawing.Size(117, 23)
+        Me.btnCari.TabIndex = 84
+        Me.btnCari.Text = "Cari Data"
+        Me.btnCari.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label1.Location = New System.Drawing.Point(8, 38)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(87, 15)
+        Me.Label1.TabIndex = 89
+        Me.Label1.Text = "Nama Penyakit"
+        '
+        'TCIRI
+        '
+        Me.TCIRI.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TCIRI.Location = New System.Drawing.Point(101, 126)
+        Me.TCIRI.Multiline = True
+        Me.TCIRI.Name = "TCIRI"
+        Me.TCIRI.Size = New System.Drawing.Size(448, 119)
+        Me.TCIRI.TabIndex = 3
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label5.Location = New System.Drawing.Point(13, 9)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(82, 15)
+        Me.Label5.TabIndex = 86
+        Me.Label5.Text = "Kode Penyakit"
+        '
+        'TNAMA
+        '
+        Me.TNAMA.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TNAMA.Location = New System.Drawing.Point(101, 35)
+        Me.TNAMA.Name = "TNAMA"
+        Me.TNAMA.Size = New System.Drawing.Size(448, 23)
+        Me.TNAMA.TabIndex = 1
+        '
+        'TKETERANGAN
+        '
+        Me.TKETERANGAN.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TKETERANGAN.Location = New System.Drawing.Point(101, 251)
+        Me.TKETERANGAN.Multiline = True
+        Me.TKETERANGAN.Name = "TKETERANGAN"
+        Me.TKETERANGAN.Size = New System.Drawing.Size(448, 119)
+        Me.TKETERANGAN.TabIndex = 4
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label4.Location = New System.Drawing.Point(28, 254)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(67, 15)
+        Me.Label4.TabIndex = 87
+        Me.Label4.Text = "Keterangan"
+        '
+        'Penyakit_Popup
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.ClientSize = New System.Drawing.Size(561, 414)
+        Me.Controls.Add(Me.TKODE)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.TJENISPENYAKIT)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.btnCari)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.TKETERANGAN)
+        Me.Controls.Add(Me.TCIRI)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.TNAMA)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Penyakit_Popup"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Form Manajemen Penyakit"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents TKODE As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TJENISPENYAKIT As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnCari As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TCIRI As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TNAMA As System.Windows.Forms.TextBox
+    Friend WithEvents TKETERANGAN As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+End Class
