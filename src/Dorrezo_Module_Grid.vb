@@ -36,4 +36,27 @@ Module Dorrezo_Module_Grid
             Next
         End If
     End Sub
+    ''' <summary>
+    ''' Posts the search box's text as "name" to a list action, binds the JSON rows to the grid,
+    ''' names the columns 0 to ThisCount and hides the id columns given.
+    ''' </summary>
+    Public Sub ThisLoadGrid(Of T)(ByVal ThisPage As String, ByVal ThisGrid As DataGridView, ByVal ThisSerach As Object, ByVal Frm As Form, ByVal ThisCount As Integer, ByVal NameOfColumns As String, ByVal SizeOfColumns As String, ByVal ParamArray HiddenColumns() As Integer)
+        Frm.Cursor = Cursors.WaitCursor
+        Try
+            CreateItemData.Clear()
+            CreateItemData.Add("name", ThisSerach.Text.Trim())
+            Dim ThisReply As Byte() = ThisAksesRole.UploadValues(New Uri("http://" & ThisServer & "/AppPuskesmasli/" & ThisPage), "POST", CreateItemData)
+            Dim ThisBinding As New BindingSource
+            ThisBinding.DataSource = JSS.Deserialize(Of List(Of T))(System.Text.Encoding.ASCII.GetString(ThisReply))
+            ThisGrid.DataSource = ThisBinding
+            CreateHeader(ThisGrid, ThisCount, NameOfColumns, SizeOfColumns)
+            For Each C As Integer In HiddenColumns
+                ThisHiddenColumn(ThisGrid, C)
+            Next
+            Frm.Cursor = Cursors.Default
+        Catch ex As Exception
+            Frm.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, ThisApplicationName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
 End Module

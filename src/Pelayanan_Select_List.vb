@@ -97,6 +97,8 @@ Public Class Pelayanan_Select_List
                     .TJENISKUNUNGAN.Text = ThisGridView.Item(9, ThisGridView.CurrentCell.RowIndex).Value
                     .TDESA.Text = ThisGridView.Item(11, ThisGridView.CurrentCell.RowIndex).Value
                     .TKECAMATAN.Text = ThisGridView.Item(12, ThisGridView.CurrentCell.RowIndex).Value
+                    .TUMUR.Text = ThisGridView.Item(5, ThisGridView.CurrentCell.RowIndex).Value
+                    ThisPasienId = ThisGridView.Item(13, ThisGridView.CurrentCell.RowIndex).Value
                 End With
             ElseIf ThisforCRUD = "pembayaran" Then
                 With Pelayanan_Pembayaran

@@ -1,0 +1,101 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Darah_List
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
+        Me.txtCari = New System.Windows.Forms.ToolStripTextBox()
+        Me.ThisGridView = New System.Windows.Forms.DataGridView()
+        Me.ToolStrip2.SuspendLayout()
+        CType(Me.ThisGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Padding = New System.Windows.Forms.Padding(11, 0, 0, 0)
+        Me.Label1.Size = New System.Drawing.Size(1008, 49)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Data Golongan Darah"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ToolStrip2.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.txtCari})
+        Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.Padding = New System.Windows.Forms.Padding(4)
+        Me.ToolStrip2.TabIndex = 2
+        '
+        'ToolStripLabel1
+        '
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Text = "Cari Kode / Nama :"
+        '
+        'txtCari
+        '
+        Me.txtCari.Name = "txtCari"
+        Me.txtCari.Size = New System.Drawing.Size(250, 23)
+        '
+        'ThisGridView
+        '
+        Me.ThisGridView.AllowUserToAddRows = False
+        Me.ThisGridView.AllowUserToDeleteRows = False
+        Me.ThisGridView.AlternatingRowsDefaultCellStyle.BackColor = System.Drawing.Color.AliceBlue
+        Me.ThisGridView.BackgroundColor = System.Drawing.Color.White
+        Me.ThisGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ThisGridView.DefaultCellStyle.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ThisGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ThisGridView.MultiSelect = False
+        Me.ThisGridView.Name = "ThisGridView"
+        Me.ThisGridView.ReadOnly = True
+        Me.ThisGridView.RowHeadersWidth = 70
+        Me.ThisGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.ThisGridView.TabIndex = 3
+        '
+        'Darah_List
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.ClientSize = New System.Drawing.Size(1008, 687)
+        Me.Controls.Add(Me.ThisGridView)
+        Me.Controls.Add(Me.ToolStrip2)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "Darah_List"
+        Me.Text = "Data Golongan Darah"
+        Me.ToolStrip2.ResumeLayout(False)
+        Me.ToolStrip2.PerformLayout()
+        CType(Me.ThisGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtCari As System.Windows.Forms.ToolStripTextBox
+    Public WithEvents ThisGridView As System.Windows.Forms.DataGridView
+End Class

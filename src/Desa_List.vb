@@ -1,0 +1,35 @@
+Public Class Desa_List
+    Private Sub Desa_List_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ThisNumberGrid = 1
+        ThisNumberPage = 1
+        ThisLoadDesa(ThisGridView, txtCari, Me)
+    End Sub
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ThisFor = "add"
+        Desa_Popup.ShowDialog()
+        ThisLoadDesa(ThisGridView, txtCari, Me)
+    End Sub
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ThisFor = "edit"
+        ' With no current row CurrentCell is Nothing, so the first read throws.
+        Try
+            With Desa_Popup
+                ' Column indexes follow the property order of ThisDesaField.
+                ThisDesaId = ThisGridView(0, ThisGridView.CurrentCell.RowIndex).Value
+                .TKODE.Text = ThisGridView(1, ThisGridView.CurrentCell.RowIndex).Value
+                .TNAMA.Text = ThisGridView(2, ThisGridView.CurrentCell.RowIndex).Value
+                .TKECAMATAN.Text = ThisGridView(3, ThisGridView.CurrentCell.RowIndex).Value
+                ThisKecamatanId = ThisGridView(4, ThisGridView.CurrentCell.RowIndex).Value
+                .ShowDialog()
+            End With
+            ThisLoadDesa(ThisGridView, txtCari, Me)
+        Catch ex As Exception
+            MsgBox("Pilih data dahulu", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
+        End Try
+    End Sub
+    Private Sub txtCari_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCari.TextChanged
+        ThisNumberPage = 1
+        ThisNumberGrid = 1
+        ThisLoadDesa(ThisGridView, txtCari, Me)
+    End Sub
+End Class

@@ -1,0 +1,110 @@
+Public Class Pasien_Baru_Popup
+    Dim TANGGALKUNJUNG, TANGGALLAHIR As String
+
+    ''' <summary>
+    ''' Add mode starts empty with today's dates; edit mode keeps what Pasien_Baru_List filled in.
+    ''' </summary>
+    Private Sub Pasien_Baru_Popup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If ThisFor = "add" Then
+            ClearTeksBox(Me)
+            CMBJENISKELAMIN.Text = ""
+            TTANGGALKUNJUNG.Value = Now
+            TTANGGALLAHIR.Value = Now
+            ThisKartuKeluargaId = "" : ThisStatusKeluargaId = "" : ThisJenisKunjunganId = "" : ThisRuanganId = ""
+            ThisJenisPerawatanId = "" : ThisJenisPelayananId = "" : ThisPoliKlinikId = "" : ThisPekerjaanJenisId = ""
+            ThisPekerjaanId = "" : ThisDesaId = "" : ThisNomorIndek = ""
+        Else
+            ' The family's index without the relation suffix, which Hubungan_Keluarga_Select_List
+            ' appends again.
+            ThisNomorIndek = Split(TNOMORINDEK.Text, ".")(0)
+        End If
+    End Sub
+
+    ' Every picker names this form through ThisforCRUD before its select list opens.
+    Private Sub btnCariKartuKeluarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariKartuKeluarga.Click
+        ThisforCRUD = "pasien baru"
+        Kartu_Keluarga_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnBuatKartuKeluarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuatKartuKeluarga.Click
+        ThisforCRUD = "pasien baru"
+        Kartu_Keluarga_Popup.ShowDialog()
+    End Sub
+
+    Private Sub btnCariHubungan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariHubungan.Click
+        ThisforCRUD = "pasien baru"
+        Hubungan_Keluarga_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnCariJenisKunjungan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariJenisKunjungan.Click
+        ThisforCRUD = "pasien baru"
+        Jenis_Kunjungan_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnCariKamar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariKamar.Click
+        ThisforCRUD = "pasien baru"
+        Kamar_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnCariJenisPerawatan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariJenisPerawatan.Click
+        ThisforCRUD = "pasien baru"
+        Jenis_Perawatan_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnCariJenisPelayanan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariJenisPelayanan.Click
+        ThisforCRUD = "pasien baru"
+        Jenis_Pelayanan_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnCariPoliKlinik_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariPoliKlinik.Click
+        ThisforCRUD = "pasien baru"
+        Poli_Klinik_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnCariJenisPekerjaan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariJenisPekerjaan.Click
+        ThisforCRUD = "pasien baru"
+        Pekerjaan_Jenis_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnCariPekerjaan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariPekerjaan.Click
+        ThisforCRUD = "pasien baru"
+        Pekerjaan_Select_List.ShowDialog()
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If TNOMORKARTUKELUARGA.Text = "" Or TSTATUSHUBUNGAN.Text = "" Or TNAMALENGKAP.Text = "" Or TJENISKUNJUNGAN.Text = "" Or TPOLIKLINIK.Text = "" Then
+            MsgBox("Kartu Keluarga, Status Hubungan, Nama, Jenis Kunjungan dan Poli Klinik Tidak Boleh Kosong", MsgBoxStyle.Critical, "Sistem Informasi Manajemen Puskesmas")
+            Exit Sub
+        End If
+        ' Same date form as the other popups: month without, day with a leading zero.
+        TANGGALKUNJUNG = Format(TTANGGALKUNJUNG.Value, "yyyy-M-dd")
+        TANGGALLAHIR = Format(TTANGGALLAHIR.Value, "yyyy-M-dd")
+        CreateItemData.Clear()
+        CreateItemData.Add("nomorindek", TNOMORINDEK.Text)
+        CreateItemData.Add("rekammedis", TREKAMMEDIS.Text)
+        CreateItemData.Add("namalengkap", TNAMALENGKAP.Text)
+        CreateItemData.Add("tanggalkunjung", TANGGALKUNJUNG)
+        CreateItemData.Add("tanggallahir", TANGGALLAHIR)
+        CreateItemData.Add("umur", TUMUR.Text)
+        CreateItemData.Add("keluhan", TKELUHAN.Text)
+        CreateItemData.Add("jeniskelamin", CMBJENISKELAMIN.Text)
+        CreateItemData.Add("rt", TRT.Text)
+        CreateItemData.Add("rw", TRW.Text)
+        CreateItemData.Add("kartukeluargaid", ThisKartuKeluargaId)
+        CreateItemData.Add("statuskeluargaid", ThisStatusKeluargaId)
+        CreateItemData.Add("jeniskunjunganid", ThisJenisKunjunganId)
+        CreateItemData.Add("ruanganid", ThisRuanganId)
+        CreateItemData.Add("jenisperawatanid", ThisJenisPerawatanId)
+        CreateItemData.Add("jenispelayananid", ThisJenisPelayananId)
+        CreateItemData.Add("poliklinikid", ThisPoliKlinikId)
+        CreateItemData.Add("pekerjaanjenisid", ThisPekerjaanJenisId)
+        CreateItemData.Add("pekerjaanid", ThisPekerjaanId)
+        CreateItemData.Add("desaid", ThisDesaId)
+        If ThisFor = "edit" Then
+            CreateItemData.Add("id", ThisPasienId)
+            EditDataForm(Me, "http://" & ThisServer & "/AppPuskesmasli/pasien.php?aksi=update")
+        Else
+            SaveDataForm(Me, "http://" & ThisServer & "/AppPuskesmasli/pasien.php?aksi=create")
+        End If
+    End Sub
+End Class

@@ -1,0 +1,12 @@
+Public Class Poli_Klinik_List
+    Private Sub Poli_Klinik_List_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ThisNumberGrid = 1
+        ThisNumberPage = 1
+        ThisLoadPoliKlinik(ThisGridView, txtCari, Me)
+    End Sub
+    Private Sub txtCari_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCari.TextChanged
+        ThisNumberPage = 1
+        ThisNumberGrid = 1
+        ThisLoadPoliKlinik(ThisGridView, txtCari, Me)
+    End Sub
+End Class

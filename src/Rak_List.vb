@@ -1,0 +1,12 @@
+Public Class Rak_List
+    Private Sub Rak_List_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ThisNumberGrid = 1
+        ThisNumberPage = 1
+        ThisLoadRak(ThisGridView, txtCari, Me)
+    End Sub
+    Private Sub txtCari_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCari.TextChanged
+        ThisNumberPage = 1
+        ThisNumberGrid = 1
+        ThisLoadRak(ThisGridView, txtCari, Me)
+    End Sub
+End Class

@@ -1,0 +1,115 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Test helper: runs the program's forms on one UI thread, as the program does, and answers the
+''' dialogs and message boxes that open while a step runs. A timer on that thread records and
+''' closes each message box, hands each expected dialog to its handler, and closes any other modal
+''' dialog, so that no run waits for a person.
+''' </summary>
+Public Module Ui
+    Public ReadOnly Server As String = If(Environment.GetEnvironmentVariable("PUSKESMAS_SERVER"), "127.0.0.1:8080")
+    Public ReadOnly Messages As New List(Of String)
+    Public Answer As DialogResult = DialogResult.Yes
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private ReadOnly Handlers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly Busy As New HashSet(Of Form)
+    Private UiThread As Thread
+    Private WithEvents Ticker As System.Windows.Forms.Timer
+
+    ''' <summary>Runs a step on the UI thread and waits for it; its exception comes back here.</summary>
+    Public Sub Run(ByVal Steps As Action)
+        SyncLock Work
+            If UiThread Is Nothing Then
+                UiThread = New Thread(AddressOf Loop_) With {.IsBackground = True}
+                UiThread.SetApartmentState(ApartmentState.STA)
+                UiThread.Start()
+            End If
+        End SyncLock
+        Dim Failure As Exception = Nothing
+        Dim Done As New ManualResetEventSlim
+        Work.Add(Sub()
+                     Try
+                         Steps()
+                         Application.DoEvents()
+                     Catch ex As Exception
+                         Failure = ex
+                     End Try
+                     Done.Set()
+                 End Sub)
+        If Not Done.Wait(180000) Then Throw New TimeoutException("UI step did not finish")
+        If Failure IsNot Nothing Then Throw New Exception(Failure.ToString(), Failure)
+    End Sub
+
+    Private Sub Loop_()
+        ThisServer = Server
+        Ticker = New System.Windows.Forms.Timer With {.Interval = 40}
+        Ticker.Start()
+        For Each Item In Work.GetConsumingEnumerable()
+            Item()
+        Next
+    End Sub
+
+    ''' <summary>The next dialog of type T that opens is handed to Handler, then closed if still open.</summary>
+    Public Sub OnDialog(Of T As Form)(ByVal Handler As Action(Of T))
+        Handlers.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Handler(CType(f, T))))
+    End Sub
+
+    ''' <summary>Clears the recorded messages and any handler left from an earlier test.</summary>
+    Public Sub Reset()
+        Messages.Clear()
+        Handlers.Clear()
+        Answer = DialogResult.Yes
+    End Sub
+
+    Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse Busy.Contains(f) Then Continue For
+            Dim Kind As Type = f.GetType()
+            If Kind.Name = "MessageBoxForm" Then
+                Busy.Add(f)
+                Messages.Add(CStr(Field(f, "msgbox_text")))
+                Dim Buttons As MessageBoxButtons = Field(f, "msgbox_buttons")
+                f.DialogResult = If(Buttons = MessageBoxButtons.YesNo OrElse Buttons = MessageBoxButtons.YesNoCancel, Answer, DialogResult.OK)
+                Continue For
+            End If
+            If Not f.Modal Then Continue For
+            Busy.Add(f)
+            Try
+                Dim Handler = Handlers.FirstOrDefault(Function(h) h.Key Is Kind)
+                If Handler.Key IsNot Nothing Then
+                    Handlers.Remove(Handler)
+                    Handler.Value.Invoke(f)
+                Else
+                    Messages.Add("dialog " & Kind.Name)
+                End If
+            Catch ex As Exception
+                Messages.Add("handler failed: " & ex.ToString())
+            Finally
+                If f.Visible Then f.Close()
+                Busy.Remove(f)
+            End Try
+        Next
+    End Sub
+
+    Private Function Field(ByVal f As Form, ByVal Name As String) As Object
+        Return f.GetType().GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    ''' <summary>Posts fields straight to a stub page, for a test's own set-up, and returns the reply.</summary>
+    Public Function Post(ByVal Page As String, ByVal ParamArray Fields() As String) As String
+        Dim Data As New Specialized.NameValueCollection
+        For i As Integer = 0 To Fields.Length - 2 Step 2
+            Data.Add(Fields(i), Fields(i + 1))
+        Next
+        Using Client As New Net.WebClient
+            Return Text.Encoding.ASCII.GetString(Client.UploadValues("http://" & Server & "/AppPuskesmasli/" & Page, "POST", Data))
+        End Using
+    End Function
+
+    ''' <summary>The cell texts of a grid's rows.</summary>
+    Public Function Cells(ByVal Grid As DataGridView) As List(Of String())
+        Return Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) If(c.Value Is Nothing, "", c.Value.ToString())).ToArray()).ToList()
+    End Function
+End Module
