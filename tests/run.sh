@@ -15,7 +15,7 @@ for _ in $(seq 50); do
 done
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 PUSKESMAS_SERVER="127.0.0.1:$port" MONO_IOMAP=all xvfb-run -a mono "$runner" \
-  tests/GALVETEC.Tests/bin/Debug/net48/GALVETEC.Tests.dll -parallel none -noshadow -xml "$work/results.xml" "$@"
+  tests/GALVETEC.Tests/bin/Debug/net48/GALVETEC.Tests.dll -parallel none -noshadow -noappdomain -xml "$work/results.xml" "$@"
 status=$?
 python3 - "$work/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET

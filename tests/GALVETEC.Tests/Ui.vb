@@ -112,4 +112,24 @@ Public Module Ui
     Public Function Cells(ByVal Grid As DataGridView) As List(Of String())
         Return Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) If(c.Value Is Nothing, "", c.Value.ToString())).ToArray()).ToList()
     End Function
+
+    ''' <summary>
+    ''' Logs in through Login_Page as a user does and returns the main form that it shows. The
+    ''' earlier main form is hidden and dropped first (closing it would end the program), so that
+    ''' the new one's Load applies this user's role.
+    ''' </summary>
+    Public Function LoginAs(ByVal User As String, ByVal Pass As String) As Main_Menu
+        With GALVETEC.My.MyProject.Forms
+            .Main_Menu.Hide()
+            .Main_Menu = Nothing
+            .Login_Page.Show()
+            .Login_Page.TSERVER.Text = Server
+            .Login_Page.btnCek.PerformClick()
+            .Login_Page.TUSER.Text = User
+            .Login_Page.TPASS.Text = Pass
+            .Login_Page.TBLOGIN.PerformClick()
+            Application.DoEvents()
+            Return .Main_Menu
+        End With
+    End Function
 End Module
