@@ -11,15 +11,20 @@ Module Dorrezo_Login
     Public JSS As New JavaScriptSerializer With {.MaxJsonLength = Integer.MaxValue}
 
     ''' <summary>
-    ''' Asks the typed server for the login page; ThisReturnCek is "OK" when it answers.
+    ''' Asks the typed server for the login page; ThisReturnCek is "OK" when it answers, and only
+    ''' then are the user and password boxes open for typing.
     ''' </summary>
     Public Sub CekServer(ByVal Frm As Form, ByVal TSERVER As TextBox, ByVal TUSER As TextBox, ByVal TPASS As TextBox)
         ThisServer = TSERVER.Text.Trim()
         ThisReturnCek = ""
+        TUSER.Enabled = False
+        TPASS.Enabled = False
         Frm.Cursor = Cursors.WaitCursor
         Try
             ThisAksesRole.DownloadString("http://" & ThisServer & "/AppPuskesmasli/login.php")
             ThisReturnCek = "OK"
+            TUSER.Enabled = True
+            TPASS.Enabled = True
             Frm.Cursor = Cursors.Default
             MsgBox("Server terhubung", MsgBoxStyle.Information, ThisApplicationName)
             TUSER.Focus()

@@ -51,6 +51,7 @@ Public Class LoaderTests
     <Fact>
     Public Sub ClinicLookupLoadersReadTheirRows()
         Run(Sub()
+                Check(AddressOf ThisLoadJenisPelayanan, "id,Kode Jenis Pelayanan,Nama Jenis Pelayanan,Keterangan")
                 Check(AddressOf ThisLoadPoliKlinik, "id,Kode Poli Klinik,Nama Poli Klinik,Keterangan")
                 Check(AddressOf ThisLoadJenisKunjungan, "id,Kode Jenis Kunjungan,Nama Jenis Kunjungan,Keterangan")
                 Check(AddressOf ThisLoadJenisPerawatan, "id,Kode Jenis Perawatan,Nama Jenis Perawatan,Keterangan")
@@ -59,6 +60,10 @@ Public Class LoaderTests
                 Check(AddressOf ThisLoadTarifJenis, "id,Kode Jenis Tarif,Nama Jenis Tarif,Keterangan")
                 Check(AddressOf ThisLoadDarah, "id,Kode Golongan Darah,Nama Golongan Darah,Keterangan")
                 Check(AddressOf ThisLoadRak, "id,Kode Rak,Nama Rak,Keterangan")
+                Check(AddressOf ThisLoadJabatan, "id,Kode Jabatan,Nama Jabatan,Keterangan")
+                Check(AddressOf ThisLoadRuangan, "id,Kode Kamar,Nama Kamar,Grup Kamar,Kelas Kamar,Keterangan", 6, 7)
+                Check(AddressOf ThisLoadGrupKamar, "id,Kode Grup Kamar,Nama Grup Kamar,Keterangan")
+                Check(AddressOf ThisLoadKelasKamar, "id,Kode Kelas Kamar,Nama Kelas Kamar,Harga,Keterangan")
                 Check(AddressOf ThisLoadPekerjaanJenis, "id,Kode Jenis Pekerjaan,Nama Jenis Pekerjaan,Keterangan")
                 Check(AddressOf ThisLoadPekerjaan, "id,Kode Pekerjaan,Nama Pekerjaan,Jenis Pekerjaan,Keterangan", 5)
                 Check(AddressOf Satuan_Obat_Module.ThisLoadSatuanObat, "id,Kode Satuan,Nama Satuan,Keterangan")

@@ -9,7 +9,10 @@ Public Class MainMenuTests
         Run(Sub()
                 Dim Menu = LoginAs("admin", "admin12345")
                 Assert.True(Menu.Visible)
-                Assert.False(GALVETEC.My.MyProject.Forms.Login_Page.Visible)
+                With GALVETEC.My.MyProject.Forms.Login_Page
+                    Assert.False(.Visible)
+                    Assert.True(.TUSER.Enabled AndAlso .TPASS.Enabled)
+                End With
                 Assert.IsType(Of Dashboard_List)(Menu.PanelIsi.Controls(0))
                 Assert.Equal("Administrator", Menu.btnUser.Text)
                 Assert.True(Menu.btn8.Enabled AndAlso Menu.btnPembayaran.Enabled AndAlso Menu.btnResepPasien.Enabled)
@@ -27,8 +30,12 @@ Public Class MainMenuTests
                 Page.btnCek.PerformClick()
                 Assert.Equal({"Isi Dahulu IP Server"}, Messages)
                 Assert.False(Page.TBLOGIN.Enabled)
+                Page.TSERVER.Text = "127.0.0.1:1"
+                Page.btnCek.PerformClick()
+                Assert.False(Page.TBLOGIN.Enabled OrElse Page.TUSER.Enabled OrElse Page.TPASS.Enabled)
                 Page.Hide()
             End Sub)
+        ThisServer = Server
     End Sub
 
     <Fact>
