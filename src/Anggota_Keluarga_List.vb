@@ -18,6 +18,8 @@ Public Class Anggota_Keluarga_List
                 ThisAnggotaKeluargaId = ThisGridView(0, ThisGridView.CurrentCell.RowIndex).Value
                 .TNOMORKK.Text = ThisGridView(1, ThisGridView.CurrentCell.RowIndex).Value
                 .TNOMORINDEK.Text = ThisGridView(2, ThisGridView.CurrentCell.RowIndex).Value
+                ' The card's index number, before the relation's suffix, for the relation picker.
+                ThisNomorIndek = Split(.TNOMORINDEK.Text, ".")(0)
                 .TNIK.Text = ThisGridView(3, ThisGridView.CurrentCell.RowIndex).Value
                 .TNAMA.Text = ThisGridView(4, ThisGridView.CurrentCell.RowIndex).Value
                 .CMBJENISKELAMIN.Text = ThisGridView(5, ThisGridView.CurrentCell.RowIndex).Value

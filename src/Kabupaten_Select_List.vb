@@ -30,8 +30,12 @@ Public Class Kabupaten_Select_List
 
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
+        ' The popup creates while ThisForForm is "add"; the caller's flags come back after it.
+        Dim ThisForFormBefore As String = ThisForForm, ThisforCRUDBefore As String = ThisforCRUD
         ThisForForm = "add"
         Kabupaten_Popup.ShowDialog()
+        ThisForForm = ThisForFormBefore
+        ThisforCRUD = ThisforCRUDBefore
         ' Reload after the dialog closes so a new regency appears.
         ThisLoadKabupaten(Me.ThisGridView, Me.TSEARCH, Me)
     End Sub
@@ -62,7 +66,6 @@ Public Class Kabupaten_Select_List
                 End With
             End If
             Me.Close()
-            ThisForForm = ""
             thisforCRUD = ""
         Catch ex As Exception
             ' With no current row, CurrentCell is Nothing and the read throws, so the form stays

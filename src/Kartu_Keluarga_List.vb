@@ -11,6 +11,9 @@ Public Class Kartu_Keluarga_List
     End Sub
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ThisFor = "edit"
+        ' Names this list as the caller, so a "pasien baru" left by the patient screens does not
+        ' make the popup create.
+        ThisforCRUD = "kartu keluarga"
         ' With no current row CurrentCell is Nothing, so the first read throws.
         Try
             With Kartu_Keluarga_Popup

@@ -22,7 +22,7 @@ Module Pasien_Lama_Module
             ThisGrid.DataSource = BindSource
             ' Headers must be set after binding, because the columns only exist once DataSource is
             ' assigned.
-            CreateHeader(ThisGrid, 21, "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung Sebelumnya,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", "10,150,200,200,100,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
+            CreateHeader(ThisGrid, 22, "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung Sebelumnya,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", "10,150,200,200,100,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
             ThisHiddenColumn(ThisGrid, 23)
             ThisHiddenColumn(ThisGrid, 24)
             ThisHiddenColumn(ThisGrid, 25)

@@ -28,8 +28,12 @@ Public Class Propinsi_Select_List
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' The popup creates while ThisForForm is "add"; the caller's flags come back after it.
+        Dim ThisForFormBefore As String = ThisForForm, ThisforCRUDBefore As String = ThisforCRUD
         ThisForForm = "add"
         Propinsi_Popup.ShowDialog()
+        ThisForForm = ThisForFormBefore
+        ThisforCRUD = ThisforCRUDBefore
         ThisLoadPropinsi(ThisGridView, TSEARCH, Me)
     End Sub
 
@@ -55,9 +59,8 @@ Public Class Propinsi_Select_List
                     .TPROPINSI.Text = ThisGridView.Item(2, ThisGridView.CurrentCell.RowIndex).Value
                 End With
             End If
-            ' Mode flags are cleared only after a successful read; an unmatched ThisforCRUD still
+            ' ThisforCRUD is cleared only after a successful read; an unmatched ThisforCRUD still
             ' closes without setting anything.
-            ThisForForm = ""
             ThisforCRUD = ""
             Me.Close()
         Catch ex As Exception

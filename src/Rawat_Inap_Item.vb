@@ -28,6 +28,7 @@ Public Class Rawat_Inap_Item
     End Sub
 
     Private Sub Rawat_Inap_Item_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Param = ""
         ClearTeksBox(Me)
         ThisGridView.Rows.Clear()
     End Sub

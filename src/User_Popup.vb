@@ -25,7 +25,8 @@ Public Class User_Popup
         CreateItemData.Add("user", TUSER.Text)
         CreateItemData.Add("pass", TPASS.Text)
         CreateItemData.Add("hak", CMBHAK.Text)
-        CreateItemData.Add("poliklinikid", ThisPoliKlinikId)
+        ' The clinic shown in the box; ThisPoliKlinikId outlives the box, which is cleared below.
+        CreateItemData.Add("poliklinikid", If(TPOLIKLINIK.Text = "", "", ThisPoliKlinikId))
         SaveDataFormWithoutNotification(Me, "http://" & ThisServer & "/AppPuskesmasli/user.php?aksi=create")
         ClearTeksBox(Me)
         ThisLoadUser(ThisGridView, TUSER, Me)

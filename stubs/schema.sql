@@ -68,19 +68,27 @@ INSERT INTO compani VALUES (1, 'PKM001', 'Puskesmas Sukamaju', 'Jl. Merdeka No. 
 
 -- clinical tables and seeds below
 -- One row per visit: a returning patient's visit is a new row with the same nomor indek, and
--- pasien_tanggal_kunjung_sebelumnya holds the date of the visit before it.
-CREATE TABLE pasien (pasien_id INTEGER PRIMARY KEY, pasien_nomor_indek TEXT, pasien_nomor_rekam_medis TEXT, pasien_nama TEXT, pasien_tanggal_kunjung_sebelumnya TEXT, pasien_tanggal_kunjung TEXT, pasien_tanggal_lahir TEXT, pasien_umur TEXT, pasien_keluhan TEXT, pasien_jk TEXT, kartu_keluarga_id INTEGER, jenis_perawatan_id INTEGER, kamar_id INTEGER, jenis_kunjungan_id INTEGER, jenis_pelayanan_id INTEGER, desa_id INTEGER, status_keluarga_id INTEGER, poliklinik_id INTEGER, pekerjaan_jenis_id INTEGER, pekerjaan_id INTEGER);
--- A service (registration at a clinic); the server numbers it (pelayanan_nomor).
+-- pasien_tanggal_kunjung_sebelumnya holds the date of the visit before it (NULL for a new
+-- patient's first visit). pasien_rt and pasien_rw hold the RT and RW the popups post.
+CREATE TABLE pasien (pasien_id INTEGER PRIMARY KEY, pasien_nomor_indek TEXT, pasien_nomor_rekam_medis TEXT, pasien_nama TEXT, pasien_tanggal_kunjung_sebelumnya TEXT, pasien_tanggal_kunjung TEXT, pasien_tanggal_lahir TEXT, pasien_umur TEXT, pasien_keluhan TEXT, pasien_jk TEXT, pasien_rt TEXT, pasien_rw TEXT, kartu_keluarga_id INTEGER, jenis_perawatan_id INTEGER, kamar_id INTEGER, jenis_kunjungan_id INTEGER, jenis_pelayanan_id INTEGER, desa_id INTEGER, status_keluarga_id INTEGER, poliklinik_id INTEGER, pekerjaan_jenis_id INTEGER, pekerjaan_id INTEGER);
+-- A service (registration at a clinic); the server numbers it (pelayanan_nomor: "PL", yyyymmdd,
+-- the day's 4-digit count) and dates it (pelayanan_tanggal "yyyy-mm-dd", local time).
 CREATE TABLE pelayanan (pelayanan_id INTEGER PRIMARY KEY, pelayanan_nomor TEXT, pelayanan_tanggal TEXT, pasien_id INTEGER, poliklinik_id INTEGER, pekerjaan_id INTEGER, pelayanan_keluhan TEXT, pelayanan_terapi TEXT);
 -- A service item: a tariff with diagnosis and doctor for a service, or an inpatient's charged
 -- item (pasien_id, date and time, no pelayanan_id). ThisDetailPelayananField and
 -- ThisPelayananHistoriField name the id detail_pelayanan_id.
 CREATE TABLE pelayanan_detail (pelayanan_detail_id INTEGER PRIMARY KEY, pelayanan_id INTEGER, pasien_id INTEGER, tarif_pelayanan_id INTEGER, diagnosa_id INTEGER, pegawai_id INTEGER, pelayanan_detail_tanggal TEXT, pelayanan_detail_jam TEXT);
+-- A prescription (Resep_Pasien_Popup: resep.php?aksi=create), one per service; the server
+-- numbers and dates it. Its drugs are the resep_detail rows of the same service, added before
+-- it is saved (resep.php?aksi=createitem).
 CREATE TABLE resep (resep_id INTEGER PRIMARY KEY, resep_nomor TEXT, resep_tanggal TEXT, pelayanan_id INTEGER, pegawai_id INTEGER);
-CREATE TABLE resep_detail (resep_detail_id INTEGER PRIMARY KEY, resep_id INTEGER, obat_id INTEGER, resep_detail_jumlah TEXT, resep_detail_aturan TEXT);
--- An inpatient examination (Rawat_Inap_Popup: rawatinap.php?aksi=createdetail).
+CREATE TABLE resep_detail (resep_detail_id INTEGER PRIMARY KEY, pelayanan_id INTEGER, obat_id INTEGER, pegawai_id INTEGER, resep_detail_jumlah TEXT, resep_detail_aturan TEXT);
+-- An inpatient examination (Rawat_Inap_Popup: rawatinap.php?aksi=createdetail); rawat_inap_keadaan
+-- holds the condition the client posts as "keadaaan".
 CREATE TABLE rawat_inap (rawat_inap_id INTEGER PRIMARY KEY, pasien_id INTEGER, pegawai_id INTEGER, rawat_inap_keluhan TEXT, rawat_inap_riwayat_sekarang TEXT, rawat_inap_riwayat_dulu TEXT, rawat_inap_tensi TEXT, rawat_inap_nadi TEXT, rawat_inap_respirasi TEXT, rawat_inap_suhu TEXT, rawat_inap_bb TEXT, rawat_inap_thorax TEXT, rawat_inap_abdomen TEXT, rawat_inap_diagnosa_sementara TEXT, rawat_inap_diagnosa_akhir TEXT, rawat_inap_tanggal TEXT, rawat_inap_jam TEXT, rawat_inap_keadaan TEXT);
--- A payment (Pelayanan_Pembayaran: pembayaran.php?aksi=updatepelayanan).
+-- A payment (Pelayanan_Pembayaran: pembayaran.php?aksi=updatepelayanan): one row per service,
+-- paying again replaces it; pembayaran_tanggal "yyyy-mm-dd".
 CREATE TABLE pembayaran (pembayaran_id INTEGER PRIMARY KEY, pelayanan_id INTEGER, pembayaran_tanggal TEXT, pembayaran_total NUMERIC, pembayaran_bayar NUMERIC, pembayaran_kembali NUMERIC);
--- A referral letter: rujukan_jenis "umum" (Rujukan_Popup) or "bpjs" (Rujuakan_BPJS_Popup).
+-- A referral letter: rujukan_jenis "umum" (Rujukan_Popup) or "bpjs" (Rujuakan_BPJS_Popup), one row
+-- each time a letter is asked for; rujukan_tanggal "yyyy-mm-dd".
 CREATE TABLE rujukan (rujukan_id INTEGER PRIMARY KEY, rujukan_jenis TEXT, rujukan_tanggal TEXT, pasien_id INTEGER, rujukan_nomor TEXT, rujukan_rumah_sakit TEXT, diagnosa_id INTEGER, poliklinik_id INTEGER, rujukan_terapi TEXT, pegawai_id INTEGER, rujukan_nomor_bpjs TEXT, rujukan_umur TEXT);

@@ -16,10 +16,12 @@ done
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 PUSKESMAS_SERVER="127.0.0.1:$port" MONO_IOMAP=all xvfb-run -a mono "$runner" \
   tests/GALVETEC.Tests/bin/Debug/net48/GALVETEC.Tests.dll -parallel none -noshadow -noappdomain -xml "$work/results.xml" "$@"
-status=$?
+# The status comes from the runner's results: Mono may crash finalizing WinForms objects after
+# the last test has run and the results are written.
 python3 - "$work/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find("assembly")
-print(f"{int(a.get('passed'))} passed, {int(a.get('failed')) + int(a.get('errors', 0))} failed, {int(a.get('skipped'))} skipped")
+failed = int(a.get("failed")) + int(a.get("errors", 0))
+print(f"{int(a.get('passed'))} passed, {failed} failed, {int(a.get('skipped'))} skipped")
+sys.exit(1 if failed or int(a.get("total")) == 0 else 0)
 PY
-exit $status
