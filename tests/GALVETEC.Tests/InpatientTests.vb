@@ -34,20 +34,6 @@ Public Class InpatientTests
         SelectButton.PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Run with a second timer that runs Ui's tick: Mono skips a timer's tick while that timer's
-    ''' own tick runs, so a dialog or message box opened inside a dialog handler would otherwise wait.
-    ''' </summary>
-    Private Shared Sub RunNested(ByVal Steps As Action)
-        Run(Sub()
-                Using Second As New Timer With {.Interval = 40}
-                    AddHandler Second.Tick, Sub(s, e) GetType(Ui).GetMethod("Ticker_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {s, e})
-                    Second.Start()
-                    Steps()
-                End Using
-            End Sub)
-    End Sub
-
     <Fact>
     Public Sub InpatientListShowsPatientsInARoomWithSearchAndPaging()
         For i = 1 To 101
@@ -73,7 +59,7 @@ Public Class InpatientTests
     <Fact>
     Public Sub ExaminationRecordIsSavedAndADischargeEndsTheStay()
         Register("RIP-SEMBUH")
-        RunNested(Sub()
+        Run(Sub()
                       Dim List = OpenList("RIP-SEMBUH")
                       Assert.Single(Cells(List.ThisGridView))
                       OnDialog(Of Rawat_Inap_Popup)(
@@ -99,7 +85,7 @@ Public Class InpatientTests
     <Fact>
     Public Sub ExaminationNeedsItsRequiredBoxesAndReferralNeedsAPatient()
         Register("RIP-RUJUK")
-        RunNested(Sub()
+        Run(Sub()
                       Dim List = OpenList("RIP-RUJUK")
                       OnDialog(Of Rawat_Inap_Popup)(
                           Sub(f)
@@ -135,7 +121,7 @@ Public Class InpatientTests
     <Fact>
     Public Sub ChargedItemsAreAddedRemovedAndKeptBySaving()
         Register("RII-SIMPAN")
-        RunNested(Sub()
+        Run(Sub()
                       Dim List = OpenList("RII-SIMPAN")
                       Dim Id = Cells(List.ThisGridView)(0)(0)
                       OnDialog(Of Rawat_Inap_Item)(
@@ -162,7 +148,7 @@ Public Class InpatientTests
     <Fact>
     Public Sub ClosingItemsWithoutSavingRemovesThePatientsItems()
         Register("RII-TUTUP")
-        RunNested(Sub()
+        Run(Sub()
                       Dim List = OpenList("RII-TUTUP")
                       Dim Id = Cells(List.ThisGridView)(0)(0)
                       OnDialog(Of Rawat_Inap_Item)(Sub(f)

@@ -12,28 +12,13 @@ Public Class MasterDataTests
         Reset()
     End Sub
 
-    ''' <summary>
-    ''' Run, answering dialogs at any depth: Mono fires no timer again while its Tick runs, so each
-    ''' tick here first starts a deeper timer for the dialogs that its handler opens.
-    ''' </summary>
-    Private Sub RunDeep(ByVal Steps As Action)
+    ''' <summary>Run, logged in as the administrator.</summary>
+    Private Sub RunAsAdmin(ByVal Steps As Action)
         Run(Sub()
-            Using Root As New Timer With {.Interval = 40}
-                AddHandler Root.Tick, AddressOf Deep
-                Root.Start()
                 Menu = LoginAs("admin", "admin12345")
                 Messages.Clear()
                 Steps()
-            End Using
-        End Sub)
-    End Sub
-
-    Private Shared Sub Deep(ByVal sender As Object, ByVal e As EventArgs)
-        Using Deeper As New Timer With {.Interval = 40}
-            AddHandler Deeper.Tick, AddressOf Deep
-            Deeper.Start()
-            GetType(Ui).GetMethod("Ticker_Tick", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {sender, e})
-        End Using
+            End Sub)
     End Sub
 
     ''' <summary>A form's control by its name (Friend ones too), or Nothing.</summary>
@@ -101,7 +86,7 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub StaffDrugsDiseasesRoomsServiceKindsJobsAndTariffsAreAddedAndEdited()
-        RunDeep(Sub()
+        RunAsAdmin(Sub()
             Assert.Equal({"H5NIP|dr. Hana|Perawat|Perempuan|Bogor|1990-3-05|0811|h@x|Jl. A|3", "H5NIP|dr. Hana S|Dokter Gigi|Perempuan|Bogor|1990-3-05|0811|h@x|Jl. A|2"},
                 AddEdit(Of Dokter_Popup)(Menu.DokterToolStripMenuItem, "H5NIP", "dr. Hana",
                     Sub(f)
@@ -173,7 +158,7 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub RegionsAreAddedAndEditedAlsoThroughThePickersOwnAdd()
-        RunDeep(Sub()
+        RunAsAdmin(Sub()
             Assert.Equal({"H5P1|Banten H5", "H5P1|Banten H5 Baru"},
                 AddEdit(Of Propinsi_Popup)(Menu.PropinsiToolStripMenuItem, "H5P1", "Banten H5", Nothing,
                     Sub(f) f.TNAMA.Text = "Banten H5 Baru"))
@@ -225,7 +210,7 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub FamilyCardsAndMembersAreAddedAndEdited()
-        RunDeep(Sub()
+        RunAsAdmin(Sub()
             Dim Index As String = Nothing
             Dim r = AddEdit(Of Kartu_Keluarga_Popup)(Menu.KartuKeluargaToolStripMenuItem, "H5KK1", "",
                 Sub(f)
@@ -272,7 +257,7 @@ Public Class MasterDataTests
     Public Sub FamilyCardShowsItsMembers()
         Post("kartukeluarga.php?aksi=create", "nomor", "H5KK2", "nomorindek", "h5x", "nama", "Joko H5")
         Post("kartukeluarga.php?aksi=create", "nomor", "H5KK3", "nomorindek", "h5y", "nama", "Lain H5")
-        RunDeep(Sub()
+        RunAsAdmin(Sub()
             Dim List = Open(Menu.KartuKeluargaToolStripMenuItem)
             Dim Id = Cells(List.ThisGridView).Where(Function(x) x(1) = "H5KK2" OrElse x(1) = "H5KK3").ToDictionary(Function(x) x(1), Function(x) x(0))
             Post("anggotakeluarga.php?aksi=create", "kartukeluargaid", Id("H5KK2"), "nomorindek", "h5x.01", "nama", "Joko H5")
@@ -289,7 +274,7 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub ViewOnlyListsShowAndSearchTheirRows()
-        RunDeep(Sub()
+        RunAsAdmin(Sub()
             For Each Item In {Menu.JabatanToolStripMenuItem, Menu.PoliKlinikToolStripMenuItem, Menu.GrupKamarToolStripMenuItem,
                               Menu.KelasKamarToolStripMenuItem, Menu.SatuanObatToolStripMenuItem, Menu.KategoriPenyakitToolStripMenuItem,
                               Menu.DarahToolStripMenuItem, Menu.RakToolStripMenuItem, Menu.Jenis_PerawatanToolStripMenuItem,
@@ -324,7 +309,7 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub CentreProfileIsSavedAndShownWhenOpenedAgain()
-        RunDeep(Sub()
+        RunAsAdmin(Sub()
             Dim Seed = {"PKM001", "Puskesmas Sukamaju", "Jl. Merdeka No. 1", "40911", "Jawa Barat", "Bandung", "Soreang", "Sukamaju", "dr. Budi Santoso"}
             Dim Saved = {"PKM-H5", "Puskesmas H5", "Jl. H5", "53261", "Jawa Tengah", "Cilacap", "Kedungreja", "Tambakreja", "drg. Siti Aminah"}
             Dim Seen As New List(Of String())
@@ -340,7 +325,7 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub UsersAreCreatedDeletedAndLogInWithTheirRole()
-        RunDeep(Sub()
+        RunAsAdmin(Sub()
             Dim Before As List(Of String()) = Nothing, After As List(Of String()) = Nothing
             OnDialog(Of User_Popup)(Sub(f)
                 Before = Cells(f.ThisGridView)
@@ -382,7 +367,7 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub PopupsRefuseEmptyRequiredFieldsAndStoreNothing()
-        RunDeep(Sub()
+        RunAsAdmin(Sub()
             SaveIncomplete(Of Dokter_Popup)(Menu.DokterToolStripMenuItem)
             SaveIncomplete(Of Obat_Popup)(Menu.ObatToolStripMenuItem)
             SaveIncomplete(Of Penyakit_Popup)(Menu.PenyakitToolStripMenuItem)

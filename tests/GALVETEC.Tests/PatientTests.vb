@@ -5,26 +5,10 @@ Imports System.Reflection
 ''' (Pasien_Riwayat) and the outpatient card pages, run from Main_Menu as a user does.
 ''' </summary>
 Public Class PatientTests
-    Private Shared Nested As Boolean
     Private Menu As Main_Menu
 
-    ''' <summary>
-    ''' Mono does not tick a WinForms timer again while its own Tick runs, so Ui's timer cannot
-    ''' answer a dialog or message box that opens inside a dialog handler. Three more timers on the
-    ''' UI thread run Ui's tick too, one for each level of nesting.
-    ''' </summary>
     Public Sub New()
         Reset()
-        Run(Sub()
-                Dim Tick = GetType(Ui).GetMethod("Ticker_Tick", BindingFlags.NonPublic Or BindingFlags.Static)
-                If Nested OrElse Tick Is Nothing Then Return
-                Nested = True
-                For i = 1 To 3
-                    Dim Extra As New System.Windows.Forms.Timer With {.Interval = 40}
-                    AddHandler Extra.Tick, Sub(t, e) Tick.Invoke(Nothing, {t, e})
-                    Extra.Start()
-                Next
-            End Sub)
     End Sub
 
     ''' <summary>A control of a form by its name (the select lists share TSEARCH, ThisGridView and btnSelect).</summary>

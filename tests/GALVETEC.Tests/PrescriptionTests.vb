@@ -25,28 +25,6 @@ Public Class PrescriptionTests
         Return Service
     End Function
 
-    ''' <summary>
-    ''' Run, answering dialogs at any depth: Mono fires no timer again while its Tick runs, so each
-    ''' tick here first starts a deeper timer for the dialogs that its handler opens.
-    ''' </summary>
-    Private Shared Sub RunDeep(ByVal Steps As Action)
-        Run(Sub()
-                Using Root As New Timer With {.Interval = 40}
-                    AddHandler Root.Tick, AddressOf Deep
-                    Root.Start()
-                    Steps()
-                End Using
-            End Sub)
-    End Sub
-
-    Private Shared Sub Deep(ByVal sender As Object, ByVal e As EventArgs)
-        Using Deeper As New Timer With {.Interval = 40}
-            AddHandler Deeper.Tick, AddressOf Deep
-            Deeper.Start()
-            GetType(Ui).GetMethod("Ticker_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {sender, e})
-        End Using
-    End Sub
-
     Private Shared Function Json(ByVal Reply As String) As List(Of Dictionary(Of String, Object))
         Return New Web.Script.Serialization.JavaScriptSerializer().Deserialize(Of List(Of Dictionary(Of String, Object)))(Reply)
     End Function
@@ -73,7 +51,7 @@ Public Class PrescriptionTests
     Public Sub WritingAPrescriptionStoresTheServiceDoctorAndDrugsAndListsIt()
         Dim Name = "Resep Tulis " & Now.Ticks Mod 100000000
         Dim Service = NewService(Name)
-        RunDeep(Sub()
+        Run(Sub()
                     Dim List = OpenList()
                     Dim Doctor = "", Added As List(Of String()) = Nothing, Kept As List(Of String()) = Nothing, Closed = False
                     OnDialog(Of Resep_Pasien_Popup)(
@@ -155,7 +133,7 @@ Public Class PrescriptionTests
     Public Sub ThePopupAsksForTheServiceAndTheDrug()
         Dim Name = "Resep Cek " & Now.Ticks Mod 100000000
         Dim Service = NewService(Name)
-        RunDeep(Sub()
+        Run(Sub()
                     Dim List = OpenList()
                     OnDialog(Of Resep_Pasien_Popup)(
                         Sub(p)

@@ -13,28 +13,6 @@ Public Class ServiceTests
         Reset()
     End Sub
 
-    ''' <summary>
-    ''' Run, answering dialogs at any depth: Mono fires no timer again while its Tick runs, so each
-    ''' tick here first starts a deeper timer for the dialogs that its handler opens.
-    ''' </summary>
-    Private Shared Sub RunDeep(ByVal Steps As Action)
-        Run(Sub()
-            Using Root As New Timer With {.Interval = 40}
-                AddHandler Root.Tick, AddressOf Deep
-                Root.Start()
-                Steps()
-            End Using
-        End Sub)
-    End Sub
-
-    Private Shared Sub Deep(ByVal sender As Object, ByVal e As EventArgs)
-        Using Deeper As New Timer With {.Interval = 40}
-            AddHandler Deeper.Tick, AddressOf Deep
-            Deeper.Start()
-            GetType(Ui).GetMethod("Ticker_Tick", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {sender, e})
-        End Using
-    End Sub
-
     Private Shared Function Ctl(ByVal f As Form, ByVal Name As String) As Object
         Return f.GetType().GetProperty(Name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
@@ -97,7 +75,7 @@ Public Class ServiceTests
     <Fact>
     Public Sub ServiceIsRegisteredNumberedSearchedAndDeleted()
         NewPatient("SVA1", "Rudi SVA")
-        RunDeep(Sub()
+        Run(Sub()
             Dim Menu = LoginAs("admin", "admin12345")
             Menu.btnRegistrasiPelayanan.PerformClick()
             Dim List = CType(Menu.PanelIsi.Controls(0), Pelayanan_List)
@@ -130,7 +108,7 @@ Public Class ServiceTests
         NewService("SVB1", "Sari SVB", "1")
         NewService("SVB2", "Tono SVB", "2")
         Post("user.php?aksi=create", "user", "svbpoli", "pass", "svbpoli123", "hak", "Petugas Poli", "poliklinikid", "2")
-        RunDeep(Sub()
+        Run(Sub()
             Dim Menu = LoginAs("svbpoli", "svbpoli123")
             Dim Dash = CType(Menu.PanelIsi.Controls(0), Dashboard_List).ThisGridView
             Menu.btnRegistrasiPelayanan.PerformClick()
@@ -162,7 +140,7 @@ Public Class ServiceTests
         Post("pelayanandetail.php?aksi=create", "pelayananid", NewService("SVC1", "Wati SVC lalu", "1"), "tarifid", "1", "diagnosaid", "1", "pegawaiid", "2")
         NewService("SVC1", "Wati SVC", "1")
         NewService("SVC2", "Wono SVC", "2")
-        RunDeep(Sub()
+        Run(Sub()
             Dim Menu = LoginAs("admin", "admin12345")
             Messages.Clear()
             Dim Items As New List(Of String()), Histori As List(Of String()) = Nothing
@@ -207,7 +185,7 @@ Public Class ServiceTests
     <Fact>
     Public Sub ServiceHistoryShowsItsItemsTotalAndReceipt()
         Dim Id = NewService("SVD1", "Joko SVD", "1", "1", "2")
-        RunDeep(Sub()
+        Run(Sub()
             Dim Menu = LoginAs("admin", "admin12345")
             Menu.btnRegistrasiPelayanan.PerformClick()
             Dim List = CType(Menu.PanelIsi.Controls(0), Pelayanan_List)
@@ -236,7 +214,7 @@ Public Class ServiceTests
     Public Sub PaymentComputesTheChangeStoresItAndShowsTheReceipt()
         NewService("SVE1", "Rina SVE", "1", "1", "2")
         NewService("SVE2", "Andi SVE", "1")
-        RunDeep(Sub()
+        Run(Sub()
             Dim Menu = LoginAs("admin", "admin12345")
             Messages.Clear()
             Dim Seen As New List(Of String), Receipts As New List(Of String)
@@ -267,7 +245,7 @@ Public Class ServiceTests
     Public Sub ReferralLetterFromServiceDetailAndInpatientIsPreviewedAndAnswered()
         NewService("SVG1", "Budi SVG", "1")
         Dim PasienId = Json(Post("pelayanan.php?aksi=view", "page", "1", "name", "Budi SVG"))(0)("pasien_id")
-        RunDeep(Sub()
+        Run(Sub()
             Dim Menu = LoginAs("admin", "admin12345")
             Messages.Clear()
             Dim Urls As New List(Of String)
@@ -317,7 +295,7 @@ Public Class ServiceTests
     <Fact>
     Public Sub BpjsReferralLetterTakesTheServicesPatientAndIsAnswered()
         NewService("SVH1", "Eko SVH", "1")
-        RunDeep(Sub()
+        Run(Sub()
             Dim Menu = LoginAs("admin", "admin12345")
             Messages.Clear()
             Dim Url As String = "", Prefilled As String = ""

@@ -51,7 +51,10 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>The next dialog of type T that opens is handed to Handler, then closed if still open.</summary>
+    ''' <summary>
+    ''' The next dialog of type T that opens is handed to Handler, then closed if still open. A
+    ''' handler may open further dialogs and message boxes; they are answered the same way.
+    ''' </summary>
     Public Sub OnDialog(Of T As Form)(ByVal Handler As Action(Of T))
         Handlers.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) Handler(CType(f, T))))
     End Sub
@@ -76,6 +79,11 @@ Public Module Ui
             End If
             If Not f.Modal Then Continue For
             Busy.Add(f)
+            ' Mono ticks no timer again while its own Tick runs, so a deeper timer answers the
+            ' dialogs and message boxes that this handler opens.
+            Dim Deeper As New System.Windows.Forms.Timer With {.Interval = 40}
+            AddHandler Deeper.Tick, AddressOf Ticker_Tick
+            Deeper.Start()
             Try
                 Dim Handler = Handlers.FirstOrDefault(Function(h) h.Key Is Kind)
                 If Handler.Key IsNot Nothing Then
@@ -88,6 +96,7 @@ Public Module Ui
                 Messages.Add("handler failed: " & ex.ToString())
             Finally
                 If f.Visible Then f.Close()
+                Deeper.Dispose()
                 Busy.Remove(f)
             End Try
         Next
