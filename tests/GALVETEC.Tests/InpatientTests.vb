@@ -11,7 +11,7 @@ Public Class InpatientTests
     ''' <summary>Registers a visit today (in room 1 unless Room is ""), as Pasien_Baru_Popup posts it.</summary>
     Private Shared Sub Register(ByVal Name As String, Optional ByVal Room As String = "1")
         Post("pasien.php?aksi=create", "nomorindek", Name, "rekammedis", "RM-" & Name, "namalengkap", Name,
-             "tanggalkunjung", Format(Now, "yyyy-M-dd"), "tanggallahir", "1990-1-01", "umur", "35", "keluhan", "Demam",
+             "tanggalkunjung", TodayText, "tanggallahir", "1990-1-01", "umur", "35", "keluhan", "Demam",
              "jeniskelamin", "Laki-laki", "rt", "01", "rw", "02", "kartukeluargaid", "", "statuskeluargaid", "1",
              "jeniskunjunganid", "1", "ruanganid", Room, "jenisperawatanid", If(Room = "", "1", "2"), "jenispelayananid", "1",
              "poliklinikid", "1", "pekerjaanjenisid", "1", "pekerjaanid", "1", "desaid", "1")
@@ -19,7 +19,7 @@ Public Class InpatientTests
 
     ''' <summary>Opens Rawat_Inap_List as a user does, with the hidden menu button shown.</summary>
     Private Shared Function OpenList(ByVal Search As String) As Rawat_Inap_List
-        Dim Menu = LoginAs("admin", "admin12345")
+        Dim Menu = LoginAsAdmin()
         Menu.btnRawatInap.Visible = True
         Menu.btnRawatInap.PerformClick()
         Dim List = CType(Menu.PanelIsi.Controls(0), Rawat_Inap_List)
@@ -27,12 +27,6 @@ Public Class InpatientTests
         Messages.Clear()
         Return List
     End Function
-
-    ''' <summary>Picks the grid row whose column Col reads Text and clicks the select button.</summary>
-    Private Shared Sub Pick(ByVal Grid As DataGridView, ByVal Col As Integer, ByVal Text As String, ByVal SelectButton As Object)
-        Grid.CurrentCell = Grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(Col).Value) = Text).Cells(Col)
-        SelectButton.PerformClick()
-    End Sub
 
     <Fact>
     Public Sub InpatientListShowsPatientsInARoomWithSearchAndPaging()
@@ -64,10 +58,8 @@ Public Class InpatientTests
                       Assert.Single(Cells(List.ThisGridView))
                       OnDialog(Of Rawat_Inap_Popup)(
                           Sub(f)
-                              OnDialog(Of Pasien_Select_List)(Sub(s) Pick(s.ThisGridView, 3, "RIP-SEMBUH", s.btnSelect))
-                              f.btnCari.PerformClick()
-                              OnDialog(Of Dokter_Select_List)(Sub(s) Pick(s.ThisGridView, 2, "dr. Budi Santoso", s.btnSelect))
-                              f.btnCariDokter.PerformClick()
+                              Pick(Of Pasien_Select_List)(f.btnCari, "RIP-SEMBUH", 3)
+                              Pick(Of Dokter_Select_List)(f.btnCariDokter, "dr. Budi Santoso")
                               Assert.Equal({"RIP-SEMBUH", "Melati 1", "Demam"}, {f.TNAMALENGKAP.Text, f.TKAMAR.Text, f.TKELUHAN.Text})
                               f.TTENSI.Text = "120/80" : f.TNADI.Text = "80" : f.TSUHU.Text = "36.5"
                               f.TDIAGNOSASEMENTARA.Text = "Demam tifoid" : f.TDIAGNOSAAKHIR.Text = "Tifoid"
@@ -91,8 +83,7 @@ Public Class InpatientTests
                           Sub(f)
                               f.btnSave.PerformClick()
                               f.btnRujukan.PerformClick()
-                              OnDialog(Of Pasien_Select_List)(Sub(s) Pick(s.ThisGridView, 3, "RIP-RUJUK", s.btnSelect))
-                              f.btnCari.PerformClick()
+                              Pick(Of Pasien_Select_List)(f.btnCari, "RIP-RUJUK", 3)
                               f.btnRujukan.PerformClick()
                               Assert.True(f.Visible)
                           End Sub)
@@ -104,11 +95,9 @@ Public Class InpatientTests
 
     ''' <summary>In an open Rawat_Inap_Item: picks the patient, then adds each tariff named.</summary>
     Private Shared Sub AddItems(ByVal f As Rawat_Inap_Item, ByVal Patient As String, ByVal ParamArray Tariffs() As String)
-        OnDialog(Of Pasien_Select_List)(Sub(s) Pick(s.ThisGridView, 3, Patient, s.btnSelect))
-        f.btnCari.PerformClick()
+        Pick(Of Pasien_Select_List)(f.btnCari, Patient, 3)
         For Each Name In Tariffs
-            OnDialog(Of Tarif_Pelayanan_Select_List)(Sub(s) Pick(s.ThisGridView, 2, Name, s.btnSelect))
-            f.btnCariItemPelayanan.PerformClick()
+            Pick(Of Tarif_Pelayanan_Select_List)(f.btnCariItemPelayanan, Name)
             f.btnTambahItem.PerformClick()
         Next
     End Sub

@@ -57,8 +57,7 @@ Public Class MainMenuTests
     <Fact>
     Public Sub EveryMenuItemOpensItsScreen()
         Run(Sub()
-                Dim Menu = LoginAs("admin", "admin12345")
-                Messages.Clear()
+                Dim Menu = LoginAsAdmin()
                 Dim Items = Menu.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Select(Function(f) TryCast(f.GetValue(Menu), ToolStripItem)).Where(Function(i) TypeOf i Is ToolStripMenuItem OrElse (TypeOf i Is ToolStripButton AndAlso i IsNot Menu.btnRawatInap)).ToList()
                 Dim Opened As New List(Of String)
                 For Each Item In Items

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The master-data jobs through Main_Menu as an administrator runs them: add and edit through
 ''' the lists' popups and pickers, the view-only lists, a card's members, the centre profile, the
@@ -15,17 +13,10 @@ Public Class MasterDataTests
     ''' <summary>Run, logged in as the administrator.</summary>
     Private Sub RunAsAdmin(ByVal Steps As Action)
         Run(Sub()
-                Menu = LoginAs("admin", "admin12345")
-                Messages.Clear()
+                Menu = LoginAsAdmin()
                 Steps()
             End Sub)
     End Sub
-
-    ''' <summary>A form's control by its name (Friend ones too), or Nothing.</summary>
-    Private Shared Function Ctl(ByVal f As Object, ByVal Name As String) As Object
-        Dim p = f.GetType().GetProperty(Name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-        Return If(p Is Nothing, Nothing, p.GetValue(f))
-    End Function
 
     Private Shared Sub Press(ByVal f As Object, ByVal Name As String)
         Ctl(f, Name).PerformClick()
@@ -34,25 +25,6 @@ Public Class MasterDataTests
     ''' <summary>Types Text into the form's box Name, if it has one.</summary>
     Private Shared Sub Type(ByVal f As Object, ByVal Name As String, ByVal Text As String)
         If Ctl(f, Name) IsNot Nothing Then Ctl(f, Name).Text = Text
-    End Sub
-
-    ''' <summary>
-    ''' Clicks a picker button; in the select list T it opens, empties the search box (an earlier
-    ''' search stays in it) and picks the row whose column Col reads Name.
-    ''' </summary>
-    Private Shared Sub Pick(Of T As Form)(ByVal Button As Object, ByVal Name As String, Optional ByVal Col As Integer = 2)
-        OnDialog(Of T)(Sub(f)
-            Type(f, "TSEARCH", "")
-            Choose(f, Name, Col)
-            Press(f, "btnSelect")
-        End Sub)
-        Button.PerformClick()
-    End Sub
-
-    ''' <summary>Makes the row whose column Col reads Name the grid's current row.</summary>
-    Private Shared Sub Choose(ByVal f As Object, ByVal Name As String, Optional ByVal Col As Integer = 1)
-        Dim Grid As DataGridView = f.ThisGridView
-        Grid.CurrentCell = Grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(Col).Value) = Name).Cells(1)
     End Sub
 
     Private Function Open(ByVal Item As ToolStripItem) As Object

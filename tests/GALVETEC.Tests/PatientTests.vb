@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Patient registration (Pasien_Baru_List), returning visits (Pasien_Lama_List), the visit history
 ''' (Pasien_Riwayat) and the outpatient card pages, run from Main_Menu as a user does.
@@ -11,30 +9,11 @@ Public Class PatientTests
         Reset()
     End Sub
 
-    ''' <summary>A control of a form by its name (the select lists share TSEARCH, ThisGridView and btnSelect).</summary>
-    Private Shared Function Ctl(Of T)(ByVal f As Form, ByVal Name As String) As T
-        Return CType(f.GetType().GetProperty(Name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), T)
-    End Function
-
-    ''' <summary>
-    ''' Clicks a picker button; in the select list T that opens, searches for Search when given,
-    ''' makes the row whose column 2 is Name current and clicks Pilih.
-    ''' </summary>
-    Private Shared Sub Pick(Of T As Form)(ByVal Button As Button, ByVal Name As String, Optional ByVal Search As String = Nothing)
-        OnDialog(Of T)(Sub(f)
-            If Search IsNot Nothing Then Ctl(Of TextBox)(f, "TSEARCH").Text = Search
-            Dim Grid = Ctl(Of DataGridView)(f, "ThisGridView")
-            Grid.CurrentCell = Grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = Name).Cells(2)
-            Ctl(Of ToolStripButton)(f, "btnSelect").PerformClick()
-        End Sub)
-        Button.PerformClick()
-    End Sub
-
     ''' <summary>Clicks a picker button and Pilih in its select list T with no current row; notes whether the list stays open.</summary>
     Private Shared Sub Unpicked(Of T As Form)(ByVal Button As Button, ByVal Stayed As List(Of Boolean))
         OnDialog(Of T)(Sub(f)
-            Ctl(Of DataGridView)(f, "ThisGridView").CurrentCell = Nothing
-            Ctl(Of ToolStripButton)(f, "btnSelect").PerformClick()
+            Choose(f, Nothing)
+            Ctl(f, "btnSelect").PerformClick()
             Stayed.Add(f.Visible)
         End Sub)
         Button.PerformClick()
@@ -54,10 +33,7 @@ Public Class PatientTests
 
     ''' <summary>Opens a menu button's List screen, logging in as admin first.</summary>
     Private Function Open(Of T As Form)(ByVal Button As Func(Of Main_Menu, ToolStripItem)) As T
-        If Menu Is Nothing Then
-            Menu = LoginAs("admin", "admin12345")
-            Messages.Clear()
-        End If
+        If Menu Is Nothing Then Menu = LoginAsAdmin()
         Button(Menu).PerformClick()
         Return CType(Menu.PanelIsi.Controls(0), T)
     End Function
@@ -75,7 +51,7 @@ Public Class PatientTests
                     k.btnSave.PerformClick()
                 End Sub)
                 p.btnBuatKartuKeluarga.PerformClick()
-                Pick(Of Kartu_Keluarga_Select_List)(p.btnCariKartuKeluarga, "PB1", "KKPB1")
+                Pick(Of Kartu_Keluarga_Select_List)(p.btnCariKartuKeluarga, "PB1", Search:="KKPB1")
                 Pick(Of Hubungan_Keluarga_Select_List)(p.btnCariHubungan, "Istri")
                 Pick(Of Jenis_Kunjungan_Select_List)(p.btnCariJenisKunjungan, "Kunjungan Sakit")
                 Pick(Of Kamar_Select_List)(p.btnCariKamar, "Melati 1")
@@ -181,7 +157,7 @@ Public Class PatientTests
             List.txtCari.Text = "PL1.01"
             Dim Row = Cells(List.ThisGridView).Single()
             Assert.All(Row, Sub(c) Assert.NotEqual("", c))
-            Assert.Equal({"PL1.01", "RMPL1", "Rudi PL", "2023-7-14", Format(Now, "yyyy-M-dd"), "1990-4-02", "34", "Kontrol", "Rawat Jalan", "Mawar 1",
+            Assert.Equal({"PL1.01", "RMPL1", "Rudi PL", "2023-7-14", TodayText, "1990-4-02", "34", "Kontrol", "Rawat Jalan", "Mawar 1",
                           "Kunjungan Sakit", "Umum", "Poli KIA", "Informal", "Pedagang", "Laki-laki", "Kepala Keluarga", "Kepala Rudi PL", "KKPL1",
                           "Sukamaju", "005", "006"}, Row.Skip(1).Take(22))
             Assert.Equal(" Rw", List.ThisGridView.Columns(22).HeaderText)

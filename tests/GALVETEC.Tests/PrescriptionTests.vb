@@ -6,14 +6,14 @@ Public Class PrescriptionTests
 
     ''' <summary>Registers a patient with today's service (the set-up the loket and poli do) and returns the service id.</summary>
     Private Shared Function NewService(ByVal Name As String) As String
-        Dim Today = Format(Now, "yyyy-M-dd"), Index = "RS" & Now.Ticks Mod 100000000
-        Post("pasien.php?aksi=create", "nomorindek", Index, "rekammedis", "RM" & Index, "namalengkap", Name, "tanggalkunjung", Today,
+        Dim Index = "RS" & Now.Ticks Mod 100000000
+        Post("pasien.php?aksi=create", "nomorindek", Index, "rekammedis", "RM" & Index, "namalengkap", Name, "tanggalkunjung", TodayText,
              "tanggallahir", "1990-1-01", "umur", "35", "keluhan", "demam", "jeniskelamin", "Perempuan", "rt", "1", "rw", "2",
              "kartukeluargaid", "1", "statuskeluargaid", "1", "jeniskunjunganid", "1", "ruanganid", "", "jenisperawatanid", "1",
              "jenispelayananid", "1", "poliklinikid", "1", "pekerjaanjenisid", "1", "pekerjaanid", "1", "desaid", "1")
         Dim Patient = Json(Post("pasien.php?aksi=view", "name", Name, "page", "1")).Single()
         Post("pelayanan.php?aksi=create", "pasienid", Patient("pasien_id"), "poliklinikid", "1", "pekerjaanid", "1", "keluhan", "batuk " & Name)
-        Return Json(Post("pelayanan.php?aksi=viewforresep", "tanggal", Today, "poliklinikid", "")).Single(Function(r) r("pasien_nama") = Name)("pelayanan_id")
+        Return Json(Post("pelayanan.php?aksi=viewforresep", "tanggal", TodayText, "poliklinikid", "")).Single(Function(r) r("pasien_nama") = Name)("pelayanan_id")
     End Function
 
     ''' <summary>A prescription for a new service, stored as the popup stores it: doctor 1, drugs 1 and 3.</summary>
@@ -25,27 +25,12 @@ Public Class PrescriptionTests
         Return Service
     End Function
 
-    Private Shared Function Json(ByVal Reply As String) As List(Of Dictionary(Of String, Object))
-        Return New Web.Script.Serialization.JavaScriptSerializer().Deserialize(Of List(Of Dictionary(Of String, Object)))(Reply)
-    End Function
-
     Private Shared Function OpenList() As Resep_Pasien_List
-        Dim Menu = LoginAs("admin", "admin12345")
+        Dim Menu = LoginAsAdmin()
         Menu.btnResepPasien.PerformClick()
         Messages.Clear()
         Return CType(Menu.PanelIsi.Controls(0), Resep_Pasien_List)
     End Function
-
-    ''' <summary>Makes the row whose column Column reads Text the current row, as a click on it does (no row for Nothing).</summary>
-    Private Shared Sub Pick(ByVal Grid As DataGridView, ByVal Column As Integer, ByVal Text As String)
-        Grid.CurrentCell = If(Text Is Nothing, Nothing, Grid.Rows(Cells(Grid).FindIndex(Function(r) r(Column) = Text)).Cells(Column))
-    End Sub
-
-    ''' <summary>Picks a row of a select list and clicks its select button.</summary>
-    Private Shared Sub Choose(ByVal Grid As DataGridView, ByVal Column As Integer, ByVal Text As String, ByVal Button As ToolStripButton)
-        Pick(Grid, Column, Text)
-        Button.PerformClick()
-    End Sub
 
     <Fact>
     Public Sub WritingAPrescriptionStoresTheServiceDoctorAndDrugsAndListsIt()
@@ -56,21 +41,19 @@ Public Class PrescriptionTests
                     Dim Doctor = "", Added As List(Of String()) = Nothing, Kept As List(Of String()) = Nothing, Closed = False
                     OnDialog(Of Resep_Pasien_Popup)(
                         Sub(p)
-                            OnDialog(Of Pelayanan_Select_List)(Sub(s) Choose(s.ThisGridView, 3, Name, s.btnSelect))
-                            p.btnCariPelayanan.PerformClick()
+                            Pick(Of Pelayanan_Select_List)(p.btnCariPelayanan, Name, 3)
                             Assert.Equal({Service, Name}, {p.TIDPELAYANAN.Text, p.TNAMALENGKAP.Text})
                             OnDialog(Of Dokter_Select_List)(Sub(d) d.btnSelect.PerformClick())
                             p.btnCariDokter.PerformClick()
                             Doctor = p.TNAMADOKTER.Text
                             For Each Item In {"Paracetamol 500 mg|10|3x1 sesudah makan", "OBH Sirup|1|2x1 sendok"}
                                 Dim Drug = Item.Split("|"c)
-                                OnDialog(Of Obat_Select_List)(Sub(o) Choose(o.ThisGridView, 2, Drug(0), o.btnSelect))
-                                p.btnCariObat.PerformClick()
+                                Pick(Of Obat_Select_List)(p.btnCariObat, Drug(0))
                                 p.TJUMLAH.Text = Drug(1) : p.TATURAN.Text = Drug(2)
                                 p.btnAddItem.PerformClick()
                             Next
                             Added = Cells(p.ThisGridView)
-                            Pick(p.ThisGridView, 1, "OBH Sirup")
+                            Choose(p, "OBH Sirup")
                             p.btnHapusItem.PerformClick()
                             Kept = Cells(p.ThisGridView)
                             p.btnSave.PerformClick()
@@ -98,7 +81,7 @@ Public Class PrescriptionTests
         Dim Service = NewPrescription(Name)
         Run(Sub()
                 Dim List = OpenList()
-                Pick(List.ThisGridView, 5, Name)
+                Choose(List, Name, 5)
                 List.btnHapus.PerformClick()
                 Assert.Equal({"Yakin data akan dihapus?", "Data berhasil dihapus"}, Messages)
                 Assert.DoesNotContain(Name, Cells(List.ThisGridView).Select(Function(r) r(5)))
@@ -112,7 +95,7 @@ Public Class PrescriptionTests
         Dim Service = NewPrescription(Name)
         Run(Sub()
                 Dim List = OpenList()
-                Pick(List.ThisGridView, 5, Name)
+                Choose(List, Name, 5)
                 Dim Posted = ""
                 OnDialog(Of Resep_Pasien_Preview)(Sub(f) Posted = CreateItemData("pelayananid"))
                 List.btnCetakResep.PerformClick()
@@ -138,10 +121,8 @@ Public Class PrescriptionTests
                     OnDialog(Of Resep_Pasien_Popup)(
                         Sub(p)
                             p.btnSave.PerformClick()
-                            OnDialog(Of Obat_Select_List)(Sub(o) Choose(o.ThisGridView, 2, Nothing, o.btnSelect))
-                            p.btnCariObat.PerformClick()
-                            OnDialog(Of Pelayanan_Select_List)(Sub(s) Choose(s.ThisGridView, 3, Name, s.btnSelect))
-                            p.btnCariPelayanan.PerformClick()
+                            Pick(Of Obat_Select_List)(p.btnCariObat, Nothing)
+                            Pick(Of Pelayanan_Select_List)(p.btnCariPelayanan, Name, 3)
                             p.btnAddItem.PerformClick()
                             p.btnHapusItem.PerformClick()
                         End Sub)

@@ -13,8 +13,7 @@ Public Class ReportTests
 
     ''' <summary>Opens Pelaporan Data from the main menu.</summary>
     Private Shared Function Open() As Pelaporan_List
-        Dim Menu = LoginAs("admin", "admin12345")
-        Messages.Clear()
+        Dim Menu = LoginAsAdmin()
         Menu.btnPelaporan.PerformClick()
         Application.DoEvents()
         Return CType(Menu.PanelIsi.Controls(0), Pelaporan_List)
@@ -66,7 +65,7 @@ Public Class ReportTests
                 ' A new patient's visit and a return visit, a service with one item, a prescription
                 ' of 7 of one drug, and a referral letter.
                 Dim Indek = Visit(Now, "Perempuan")
-                Post("pasienlama.php?aksi=create", "nomorindek", Indek, "namalengkap", "Pasien Laporan", "tanggalkunjung", Format(Now, "yyyy-M-dd"),
+                Post("pasienlama.php?aksi=create", "nomorindek", Indek, "namalengkap", "Pasien Laporan", "tanggalkunjung", TodayText,
                      "jeniskelamin", "Perempuan", "poliklinikid", "3", "pekerjaanid", "2", "jenispelayananid", "3")
                 Dim PasienId = Regex.Match(Post("pasien.php?aksi=view", "name", Indek), """pasien_id"":""(\d+)""").Groups(1).Value
                 Post("pelayanan.php?aksi=create", "pasienid", PasienId, "poliklinikid", "3", "pekerjaanid", "2", "keluhan", "Sakit gigi")

@@ -7,41 +7,18 @@ Imports System.Reflection
 ''' Main_Menu as a user does.
 ''' </summary>
 Public Class ServiceTests
-    Private Shared ReadOnly Today As String = Format(Now, "yyyy-M-dd")
-
     Public Sub New()
         Reset()
     End Sub
 
-    Private Shared Function Ctl(ByVal f As Form, ByVal Name As String) As Object
-        Return f.GetType().GetProperty(Name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-    End Function
-
-    ''' <summary>
-    ''' Answers the next select list of type T: types Search into the box Box when given, makes the
-    ''' first row whose column Col is Name current and clicks Pilih.
-    ''' </summary>
-    Private Shared Sub Pick(Of T As Form)(ByVal Name As String, Optional ByVal Col As Integer = 2, Optional ByVal Box As String = "TSEARCH", Optional ByVal Search As String = Nothing)
-        OnDialog(Of T)(Sub(f)
-            If Search IsNot Nothing Then Ctl(f, Box).Text = Search
-            Dim Grid As DataGridView = Ctl(f, "ThisGridView")
-            Grid.CurrentCell = Grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(Col).Value) = Name).Cells(1)
-            Ctl(f, "btnSelect").PerformClick()
-        End Sub)
+    ''' <summary>Clicks Button and picks the service (column 3 is the patient's name) in Pelayanan_Select_List.</summary>
+    Private Shared Sub PickService(ByVal Button As Object, ByVal Patient As String)
+        Pick(Of Pelayanan_Select_List)(Button, Patient, 3, Patient, "TNAMAPASIEN")
     End Sub
-
-    ''' <summary>The service (column 3 is the patient's name) picked in Pelayanan_Select_List.</summary>
-    Private Shared Sub PickService(ByVal Patient As String)
-        Pick(Of Pelayanan_Select_List)(Patient, 3, "TNAMAPASIEN", Patient)
-    End Sub
-
-    Private Shared Function Json(ByVal Text As String) As List(Of Dictionary(Of String, String))
-        Return JSS.Deserialize(Of List(Of Dictionary(Of String, String)))(Text)
-    End Function
 
     ''' <summary>A patient's visit today (index Index, clinic 1, village Sukamaju), for a test's set-up.</summary>
     Private Shared Function NewPatient(ByVal Index As String, ByVal Name As String) As String
-        Post("pasien.php?aksi=create", "nomorindek", Index, "rekammedis", "RM" & Index, "namalengkap", Name, "tanggalkunjung", Today,
+        Post("pasien.php?aksi=create", "nomorindek", Index, "rekammedis", "RM" & Index, "namalengkap", Name, "tanggalkunjung", TodayText,
              "tanggallahir", "1990-4-02", "umur", "34", "keluhan", "Demam", "jeniskelamin", "Laki-laki", "rt", "001", "rw", "002",
              "kartukeluargaid", "", "statuskeluargaid", "1", "jeniskunjunganid", "1", "ruanganid", "", "jenisperawatanid", "1",
              "jenispelayananid", "1", "poliklinikid", "1", "pekerjaanjenisid", "2", "pekerjaanid", "3", "desaid", "1")
@@ -82,8 +59,8 @@ Public Class ServiceTests
             Messages.Clear()
             OnDialog(Of Pelayanan_Popup)(Sub(p)
                 p.btnSave.PerformClick()
-                Pick(Of Pasien_Select_List)("Rudi SVA", 3, "TNAMAPASIEN", "Rudi SVA") : p.btnCariPasien.PerformClick()
-                Pick(Of Poli_Klinik_Select_List)("Poli Gigi") : p.btnCariPoliKlinik.PerformClick()
+                Pick(Of Pasien_Select_List)(p.btnCariPasien, "Rudi SVA", 3, "Rudi SVA", "TNAMAPASIEN")
+                Pick(Of Poli_Klinik_Select_List)(p.btnCariPoliKlinik, "Poli Gigi")
                 Assert.Equal("SVA1", p.TNOMORINDEK.Text)
                 p.TKELUHAN.Text = "Sakit gigi SVA"
                 p.btnSave.PerformClick()
@@ -141,8 +118,7 @@ Public Class ServiceTests
         NewService("SVC1", "Wati SVC", "1")
         NewService("SVC2", "Wono SVC", "2")
         Run(Sub()
-            Dim Menu = LoginAs("admin", "admin12345")
-            Messages.Clear()
+            Dim Menu = LoginAsAdmin()
             Dim Items As New List(Of String()), Histori As List(Of String()) = Nothing
             OnDialog(Of Pelayanan_Detail_Popup)(Sub(d)
                 d.btnTambahItem.PerformClick()
@@ -163,10 +139,10 @@ Public Class ServiceTests
                 End Sub)
                 d.btnCariPelayanan.PerformClick()
                 Histori = Cells(d.ThisGridHistori)
-                Pick(Of Dokter_Select_List)("dr. Budi Santoso") : d.btnCariDokter.PerformClick()
+                Pick(Of Dokter_Select_List)(d.btnCariDokter, "dr. Budi Santoso")
                 For Each Item In {({"Pemeriksaan Umum", "ISPA"}), ({"Cabut Gigi", "Hipertensi esensial"})}
-                    Pick(Of Tarif_Pelayanan_Select_List)(Item(0)) : d.btnCariTarif.PerformClick()
-                    Pick(Of Diagnosa_Select_List)(Item(1)) : d.btnCariDiagnosa.PerformClick()
+                    Pick(Of Tarif_Pelayanan_Select_List)(d.btnCariTarif, Item(0))
+                    Pick(Of Diagnosa_Select_List)(d.btnCariDiagnosa, Item(1))
                     d.btnTambahItem.PerformClick()
                 Next
                 Items.AddRange(Cells(d.ThisGridView))
@@ -178,7 +154,7 @@ Public Class ServiceTests
             Assert.Equal({"Pemeriksaan Umum|ISPA|15000", "Cabut Gigi|Hipertensi esensial|35000", "Cabut Gigi|Hipertensi esensial|35000"},
                          Items.Select(Function(r) String.Join("|", r.Skip(1))))
             Assert.Equal({"Lengkapi data dahulu", "Yakin data akan dihapus?", "Data berhasil dihapus"}, Messages)
-            Assert.Contains({Today, "A09", "Diare dan gastroenteritis", "drg. Siti Aminah"}, Histori.Select(Function(r) r.Skip(1).ToArray()))
+            Assert.Contains({TodayText, "A09", "Diare dan gastroenteritis", "drg. Siti Aminah"}, Histori.Select(Function(r) r.Skip(1).ToArray()))
         End Sub)
     End Sub
 
@@ -215,13 +191,12 @@ Public Class ServiceTests
         NewService("SVE1", "Rina SVE", "1", "1", "2")
         NewService("SVE2", "Andi SVE", "1")
         Run(Sub()
-            Dim Menu = LoginAs("admin", "admin12345")
-            Messages.Clear()
+            Dim Menu = LoginAsAdmin()
             Dim Seen As New List(Of String), Receipts As New List(Of String)
             For Each Patient In {"Rina SVE", "Andi SVE"}
                 OnDialog(Of Pelayanan_Pembayaran)(Sub(p)
                     p.btnSimpan.PerformClick()
-                    PickService(Patient) : p.btnCariPelayanan.PerformClick()
+                    PickService(p.btnCariPelayanan, Patient)
                     ' A short payment gives a negative change.
                     For Each Paid In {"40000", "60000"}
                         p.TBAYAR.Text = Paid
@@ -246,22 +221,21 @@ Public Class ServiceTests
         NewService("SVG1", "Budi SVG", "1")
         Dim PasienId = Json(Post("pelayanan.php?aksi=view", "page", "1", "name", "Budi SVG"))(0)("pasien_id")
         Run(Sub()
-            Dim Menu = LoginAs("admin", "admin12345")
-            Messages.Clear()
+            Dim Menu = LoginAsAdmin()
             Dim Urls As New List(Of String)
             Dim Letter = Sub(Hospital As String)
                 OnDialog(Of Rujukan_Popup)(Sub(r)
                     r.btnPreview.PerformClick()
                     r.TNOMORRUJUKAN.Text = "RJ/SVG 1" : r.TRUMAHSAKIT.Text = Hospital : r.TTERAPI.Text = "Istirahat"
-                    Pick(Of Poli_Klinik_Select_List)("Poli KIA") : r.btnCariPoli.PerformClick()
-                    Pick(Of Diagnosa_Select_List)("ISPA") : r.btnCariDiagnosa.PerformClick()
+                    Pick(Of Poli_Klinik_Select_List)(r.btnCariPoli, "Poli KIA")
+                    Pick(Of Diagnosa_Select_List)(r.btnCariDiagnosa, "ISPA")
                     OnDialog(Of Rujukan_Preview)(Sub(v) Urls.Add(LetterUrl(r, "pelayanan.php?aksi=suratrujukan")))
                     r.btnPreview.PerformClick()
                 End Sub)
             End Sub
             OnDialog(Of Pelayanan_Detail_Popup)(Sub(d)
                 d.btnRujukan.PerformClick()
-                PickService("Budi SVG") : d.btnCariPelayanan.PerformClick()
+                PickService(d.btnCariPelayanan, "Budi SVG")
                 Letter("RSUD Soreang & Anak")
                 d.btnRujukan.PerformClick()
             End Sub)
@@ -270,7 +244,7 @@ Public Class ServiceTests
             Menu.btnRawatInap.PerformClick()
             OnDialog(Of Rawat_Inap_Popup)(Sub(i)
                 i.btnRujukan.PerformClick()
-                Pick(Of Pasien_Select_List)("Budi SVG", 3) : i.btnCari.PerformClick()
+                Pick(Of Pasien_Select_List)(i.btnCari, "Budi SVG", 3)
                 Letter("RS Paru SVG")
                 i.btnRujukan.PerformClick()
             End Sub)
@@ -296,20 +270,19 @@ Public Class ServiceTests
     Public Sub BpjsReferralLetterTakesTheServicesPatientAndIsAnswered()
         NewService("SVH1", "Eko SVH", "1")
         Run(Sub()
-            Dim Menu = LoginAs("admin", "admin12345")
-            Messages.Clear()
+            Dim Menu = LoginAsAdmin()
             Dim Url As String = "", Prefilled As String = ""
             OnDialog(Of Pelayanan_Detail_Popup)(Sub(d)
                 d.btnRujukanBPJS.PerformClick()
-                PickService("Eko SVH") : d.btnCariPelayanan.PerformClick()
-                Pick(Of Dokter_Select_List)("dr. Budi Santoso") : d.btnCariDokter.PerformClick()
+                PickService(d.btnCariPelayanan, "Eko SVH")
+                Pick(Of Dokter_Select_List)(d.btnCariDokter, "dr. Budi Santoso")
                 OnDialog(Of Rujuakan_BPJS_Popup)(Sub(b)
                     ' No diagnosis was picked in the detail popup yet.
                     Prefilled = String.Join("|", b.TNAMAPASIEN.Text, b.TUMUR.Text, b.TNAMADOKTER.Text, b.TDIAGNOSA.Text)
                     b.btnPreview.PerformClick()
-                    Pick(Of Diagnosa_Select_List)("ISPA") : b.btnCariDiagnosa.PerformClick()
-                    Pick(Of Poli_Klinik_Select_List)("Poli Gigi") : b.btnCariPoli.PerformClick()
-                    Pick(Of Dokter_Select_List)("drg. Siti Aminah") : b.btnCariDokter.PerformClick()
+                    Pick(Of Diagnosa_Select_List)(b.btnCariDiagnosa, "ISPA")
+                    Pick(Of Poli_Klinik_Select_List)(b.btnCariPoli, "Poli Gigi")
+                    Pick(Of Dokter_Select_List)(b.btnCariDokter, "drg. Siti Aminah")
                     b.TNOMORBPJS.Text = "0001234567" : b.TNOMORRUJUKAN.Text = "BP1" : b.TRUMAHSAKIT.Text = "RSUD SVH" : b.TTERAPI.Text = "Kontrol"
                     OnDialog(Of Rujukan_Preview)(Sub(v) Url = LetterUrl(b, "suratrujukanbpjs.php?aksi=bpjs"))
                     b.btnPreview.PerformClick()

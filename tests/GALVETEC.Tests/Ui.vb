@@ -141,4 +141,43 @@ Public Module Ui
             Return .Main_Menu
         End With
     End Function
+
+    ''' <summary>Logs in as the administrator (LoginAs) and clears the messages the login left.</summary>
+    Public Function LoginAsAdmin() As Main_Menu
+        Dim Menu = LoginAs("admin", "admin12345")
+        Messages.Clear()
+        Return Menu
+    End Function
+
+    ''' <summary>A form's control (Friend ones too) by its name, or Nothing.</summary>
+    Public Function Ctl(ByVal f As Object, ByVal Name As String) As Object
+        Dim p = f.GetType().GetProperty(Name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Return If(p Is Nothing, Nothing, p.GetValue(f))
+    End Function
+
+    ''' <summary>Makes the row whose column Col reads Name the current row of form f's ThisGridView (no current row for Nothing).</summary>
+    Public Sub Choose(ByVal f As Object, ByVal Name As String, Optional ByVal Col As Integer = 1)
+        Dim Grid As DataGridView = Ctl(f, "ThisGridView")
+        Grid.CurrentCell = If(Name Is Nothing, Nothing, Grid.Rows(Cells(Grid).FindIndex(Function(r) r(Col) = Name)).Cells(Col))
+    End Sub
+
+    ''' <summary>Clicks Button; in the select list T it opens, types Search into its box Box if it has one (so by default empties an earlier search), chooses the row whose column Col reads Name and clicks btnSelect.</summary>
+    Public Sub Pick(Of T As Form)(ByVal Button As Object, ByVal Name As String, Optional ByVal Col As Integer = 2, Optional ByVal Search As String = "", Optional ByVal Box As String = "TSEARCH")
+        OnDialog(Of T)(Sub(f)
+                           If Ctl(f, Box) IsNot Nothing Then Ctl(f, Box).Text = Search
+                           Choose(f, Name, Col)
+                           Ctl(f, "btnSelect").PerformClick()
+                       End Sub)
+        Button.PerformClick()
+    End Sub
+
+    ''' <summary>The rows of a stub's JSON list reply, each a dictionary of field name to value.</summary>
+    Public Function Json(ByVal Reply As String) As List(Of Dictionary(Of String, Object))
+        Return JSS.Deserialize(Of List(Of Dictionary(Of String, Object)))(Reply)
+    End Function
+
+    ''' <summary>Today's date as the forms post it (yyyy-M-dd).</summary>
+    Public Function TodayText() As String
+        Return Format(Now, "yyyy-M-dd")
+    End Function
 End Module
