@@ -182,4 +182,40 @@ Module Pasien_Baru_Module
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Posts a visit from Pasien_Baru_Popup or Pasien_Lama_Popup (the same boxes and picked ids) to
+    ''' ThisPage's create, or its update with the row id when ThisFor is "edit".
+    ''' </summary>
+    Public Sub SavePasienForm(ByVal Frm As Form, ByVal ThisPage As String)
+        Dim Box = Function(Name As String) Frm.Controls.Find(Name, True)(0)
+        CreateItemData.Clear()
+        CreateItemData.Add("nomorindek", Box("TNOMORINDEK").Text)
+        CreateItemData.Add("rekammedis", Box("TREKAMMEDIS").Text)
+        CreateItemData.Add("namalengkap", Box("TNAMALENGKAP").Text)
+        ' Same date form as the other popups: month without, day with a leading zero.
+        CreateItemData.Add("tanggalkunjung", Format(CType(Box("TTANGGALKUNJUNG"), DateTimePicker).Value, "yyyy-M-dd"))
+        CreateItemData.Add("tanggallahir", Format(CType(Box("TTANGGALLAHIR"), DateTimePicker).Value, "yyyy-M-dd"))
+        CreateItemData.Add("umur", Box("TUMUR").Text)
+        CreateItemData.Add("keluhan", Box("TKELUHAN").Text)
+        CreateItemData.Add("jeniskelamin", Box("CMBJENISKELAMIN").Text)
+        CreateItemData.Add("rt", Box("TRT").Text)
+        CreateItemData.Add("rw", Box("TRW").Text)
+        CreateItemData.Add("kartukeluargaid", ThisKartuKeluargaId)
+        CreateItemData.Add("statuskeluargaid", ThisStatusKeluargaId)
+        CreateItemData.Add("jeniskunjunganid", ThisJenisKunjunganId)
+        CreateItemData.Add("ruanganid", ThisRuanganId)
+        CreateItemData.Add("jenisperawatanid", ThisJenisPerawatanId)
+        CreateItemData.Add("jenispelayananid", ThisJenisPelayananId)
+        CreateItemData.Add("poliklinikid", ThisPoliKlinikId)
+        CreateItemData.Add("pekerjaanjenisid", ThisPekerjaanJenisId)
+        CreateItemData.Add("pekerjaanid", ThisPekerjaanId)
+        CreateItemData.Add("desaid", ThisDesaId)
+        If ThisFor = "edit" Then
+            CreateItemData.Add("id", ThisPasienId)
+            EditDataForm(Frm, "http://" & ThisServer & "/AppPuskesmasli/" & ThisPage & "?aksi=update")
+        Else
+            SaveDataForm(Frm, "http://" & ThisServer & "/AppPuskesmasli/" & ThisPage & "?aksi=create")
+        End If
+    End Sub
 End Module

@@ -1,5 +1,4 @@
 Public Class Pasien_Lama_Popup
-    Dim TANGGALKUNJUNG, TANGGALLAHIR As String
 
     ''' <summary>
     ''' Add mode starts empty; edit mode keeps what Pasien_Lama_List filled in, history included.
@@ -67,34 +66,6 @@ Public Class Pasien_Lama_Popup
             MsgBox("Pasien, Jenis Kunjungan dan Poli Klinik Tidak Boleh Kosong", MsgBoxStyle.Critical, "Sistem Informasi Manajemen Puskesmas")
             Exit Sub
         End If
-        TANGGALKUNJUNG = Format(TTANGGALKUNJUNG.Value, "yyyy-M-dd")
-        TANGGALLAHIR = Format(TTANGGALLAHIR.Value, "yyyy-M-dd")
-        CreateItemData.Clear()
-        CreateItemData.Add("nomorindek", TNOMORINDEK.Text)
-        CreateItemData.Add("rekammedis", TREKAMMEDIS.Text)
-        CreateItemData.Add("namalengkap", TNAMALENGKAP.Text)
-        CreateItemData.Add("tanggalkunjung", TANGGALKUNJUNG)
-        CreateItemData.Add("tanggallahir", TANGGALLAHIR)
-        CreateItemData.Add("umur", TUMUR.Text)
-        CreateItemData.Add("keluhan", TKELUHAN.Text)
-        CreateItemData.Add("jeniskelamin", CMBJENISKELAMIN.Text)
-        CreateItemData.Add("rt", TRT.Text)
-        CreateItemData.Add("rw", TRW.Text)
-        CreateItemData.Add("kartukeluargaid", ThisKartuKeluargaId)
-        CreateItemData.Add("statuskeluargaid", ThisStatusKeluargaId)
-        CreateItemData.Add("jeniskunjunganid", ThisJenisKunjunganId)
-        CreateItemData.Add("ruanganid", ThisRuanganId)
-        CreateItemData.Add("jenisperawatanid", ThisJenisPerawatanId)
-        CreateItemData.Add("jenispelayananid", ThisJenisPelayananId)
-        CreateItemData.Add("poliklinikid", ThisPoliKlinikId)
-        CreateItemData.Add("pekerjaanjenisid", ThisPekerjaanJenisId)
-        CreateItemData.Add("pekerjaanid", ThisPekerjaanId)
-        CreateItemData.Add("desaid", ThisDesaId)
-        If ThisFor = "edit" Then
-            CreateItemData.Add("id", ThisPasienId)
-            EditDataForm(Me, "http://" & ThisServer & "/AppPuskesmasli/pasienlama.php?aksi=update")
-        Else
-            SaveDataForm(Me, "http://" & ThisServer & "/AppPuskesmasli/pasienlama.php?aksi=create")
-        End If
+        SavePasienForm(Me, "pasienlama.php")
     End Sub
 End Class
