@@ -71,6 +71,7 @@ Partial Class Diagnosa_List
         '
         Me.txtCari.Name = "txtCari"
         Me.txtCari.Size = New System.Drawing.Size(250, 23)
+        Me.txtCari.TextBox.MinimumSize = New System.Drawing.Size(250, 0)
         '
         'ThisGridView
         '

@@ -29,6 +29,10 @@ Module Dorrezo_Module_Grid
             ThisGrid.Columns(R).Width = CInt(ThisArrSizeOfColumns(R))
         Next
         ThisGrid.Columns(0).Visible = False
+        ' Mono sizes a row without its cells' padding and then draws no text in it.
+        For Each ThisRow As DataGridViewRow In ThisGrid.Rows
+            ThisRow.MinimumHeight = ThisGrid.RowTemplate.Height + ThisGrid.DefaultCellStyle.Padding.Vertical
+        Next
         If Not ThisGrid Is Nothing Then
             ' Skips the last row; row r is numbered r + ThisNumberGrid.
             For r As Integer = 0 To ThisGrid.Rows.Count - 2 'Row

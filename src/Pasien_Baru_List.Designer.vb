@@ -201,6 +201,7 @@ Partial Class Pasien_Baru_List
         '
         Me.txtCari.Name = "txtCari"
         Me.txtCari.Size = New System.Drawing.Size(250, 23)
+        Me.txtCari.TextBox.MinimumSize = New System.Drawing.Size(250, 0)
         '
         'ToolStripButton9
         '

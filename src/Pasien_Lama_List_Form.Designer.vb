@@ -200,6 +200,7 @@ Partial Class Pasien_Lama_List
         '
         Me.txtCari.Name = "txtCari"
         Me.txtCari.Size = New System.Drawing.Size(250, 23)
+        Me.txtCari.TextBox.MinimumSize = New System.Drawing.Size(250, 0)
         '
         'ToolStripButton9
         '

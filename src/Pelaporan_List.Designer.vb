@@ -167,6 +167,7 @@ Partial Class Pelaporan_List
         '
         Me.TTAHUN.Name = "TTAHUN"
         Me.TTAHUN.Size = New System.Drawing.Size(100, 23)
+        Me.TTAHUN.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'btnTampilkan
         '

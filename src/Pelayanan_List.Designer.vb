@@ -177,6 +177,7 @@ Partial Class Pelayanan_List
         '
         Me.txtCari.Name = "txtCari"
         Me.txtCari.Size = New System.Drawing.Size(250, 23)
+        Me.txtCari.TextBox.MinimumSize = New System.Drawing.Size(250, 0)
         Me.txtCari.Visible = False
         '
         'ToolStripButton9

@@ -66,6 +66,7 @@ Partial Class Rawat_Inap_List
         'txtCari
         '
         Me.txtCari.Size = New System.Drawing.Size(200, 23)
+        Me.txtCari.TextBox.MinimumSize = New System.Drawing.Size(200, 0)
         Me.txtCari.Name = "txtCari"
         '
         'ToolStrip2

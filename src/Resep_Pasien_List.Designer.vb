@@ -170,6 +170,7 @@ Partial Class Resep_Pasien_List
         '
         Me.txtCari.Name = "txtCari"
         Me.txtCari.Size = New System.Drawing.Size(250, 23)
+        Me.txtCari.TextBox.MinimumSize = New System.Drawing.Size(250, 0)
         '
         'ToolStripButton9
         '

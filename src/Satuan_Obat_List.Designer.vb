@@ -57,6 +57,7 @@ Partial Class Satuan_Obat_List
         '
         Me.txtCari.Name = "txtCari"
         Me.txtCari.Size = New System.Drawing.Size(250, 23)
+        Me.txtCari.TextBox.MinimumSize = New System.Drawing.Size(250, 0)
         '
         'ThisGridView
         '
