@@ -6,11 +6,11 @@ Public Class Desa_Popup
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' True when code or name is empty, which stops the save.
-        Dim Valid As Boolean = (TKODE.Text = "" Or TNAMA.Text = "")
+        ' True when the district, code or name is empty, which stops the save.
+        Dim Valid As Boolean = (TKECAMATAN.Text = "" Or TKODE.Text = "" Or TNAMA.Text = "")
 
         If Valid = True Then
-            MsgBox("Kode dan Nama Tidak Boleh Kosong", MsgBoxStyle.Critical, "Sistem Informasi Manajemen Puskesmas")
+            MsgBox("Kecamatan, Kode dan Nama Tidak Boleh Kosong", MsgBoxStyle.Critical, "Sistem Informasi Manajemen Puskesmas")
             Exit Sub
         End If
 

@@ -58,6 +58,7 @@ Public Class Pasien_Select_List
                     ' A DBNull cell cannot convert to String and throws, so a failure partway
                     ' leaves the target form partly filled.
                     .TNOMORINDEK.Text = ThisGridView.Item(1, ThisGridView.CurrentCell.RowIndex).Value
+                    .TREKAMMEDIS.Text = ThisGridView.Item(2, ThisGridView.CurrentCell.RowIndex).Value
                     .TNOMORKARTUKELUARGA.Text = ThisGridView.Item(18, ThisGridView.CurrentCell.RowIndex).Value
                     .TNAMAKEPALAKELUARGA.Text = ThisGridView.Item(17, ThisGridView.CurrentCell.RowIndex).Value
                     .TNAMALENGKAP.Text = ThisGridView.Item(3, ThisGridView.CurrentCell.RowIndex).Value

@@ -47,10 +47,10 @@ Public Class Tarif_Pelayanan_Popup
     End Sub
 
     ''' <summary>
-    ''' Recomputed only when the equipment fee changes; Val reads leading digits, so "1000" and
-    ''' "2500" give 3500, and text without a number counts as 0.
+    ''' Recomputed when either fee changes; Val reads leading digits, so "1000" and "2500" give
+    ''' 3500, and text without a number counts as 0.
     ''' </summary>
-    Private Sub TPERALATAN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TPERALATAN.TextChanged
+    Private Sub TPERALATAN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TPERALATAN.TextChanged, TSARANA.TextChanged
         'sarana di tambah alat 
         THARGA.Text = Val(TSARANA.Text) + Val(TPERALATAN.Text)
 

@@ -115,16 +115,14 @@ Public Class MasterDataTests
                         f.TNAMA.Text = "Nelayan Tambak"
                         Pick(Of Pekerjaan_Jenis_Select_List)(f.btnCari, "Formal")
                     End Sub))
-            ' The total is sarana + alat.
-            Assert.Equal({"H5TP|Jahit Luka|Tindakan|12000|3000|15000|Per luka|2", "H5TP|Jahit Luka|Tindakan|20000|5000|25000|Per luka|2"},
+            ' The total is sarana + alat, also when only sarana changes.
+            Assert.Equal({"H5TP|Jahit Luka|Tindakan|12000|3000|15000|Per luka|2", "H5TP|Jahit Luka|Tindakan|20000|3000|23000|Per luka|2"},
                 AddEdit(Of Tarif_Pelayanan_Popup)(Menu.TarifToolStripMenuItem, "H5TP", "Jahit Luka",
                     Sub(f)
                         f.TKETERANGAN.Text = "Per luka" : f.TSARANA.Text = "12000" : f.TPERALATAN.Text = "3000"
                         Pick(Of Tarif_Jenis_Select_List)(f.btnCari, "Tindakan")
                     End Sub,
-                    Sub(f)
-                        f.TSARANA.Text = "20000" : f.TPERALATAN.Text = "5000"
-                    End Sub))
+                    Sub(f) f.TSARANA.Text = "20000"))
         End Sub)
     End Sub
 
@@ -325,12 +323,13 @@ Public Class MasterDataTests
     End Sub
 
     ''' <summary>
-    ''' Opens popup P through list Item's Add, types only a code where it has a code box, and saves;
-    ''' the popup stays open, having stored nothing.
+    ''' Opens popup P through list Item's Add, types only a code where it has a code box (and Name
+    ''' where given), and saves; the popup stays open, having stored nothing.
     ''' </summary>
-    Private Sub SaveIncomplete(Of P As Form)(ByVal Item As ToolStripItem)
+    Private Sub SaveIncomplete(Of P As Form)(ByVal Item As ToolStripItem, Optional ByVal Name As String = "")
         OnDialog(Of P)(Sub(f)
             Type(f, "TKODE", "H5X")
+            Type(f, "TNAMA", Name)
             Press(f, "btnSave")
             Assert.True(f.Visible)
         End Sub)
@@ -349,9 +348,10 @@ Public Class MasterDataTests
             SaveIncomplete(Of Tarif_Pelayanan_Popup)(Menu.TarifToolStripMenuItem)
             SaveIncomplete(Of Kartu_Keluarga_Popup)(Menu.KartuKeluargaToolStripMenuItem)
             SaveIncomplete(Of Propinsi_Popup)(Menu.PropinsiToolStripMenuItem)
-            SaveIncomplete(Of Kabupaten_Popup)(Menu.KabupatenToolStripMenuItem)
-            SaveIncomplete(Of Kecamatan_Popup)(Menu.KecamatanToolStripMenuItem)
-            SaveIncomplete(Of Desa_Popup)(Menu.DesaToolStripMenuItem)
+            ' A region needs its parent picked.
+            SaveIncomplete(Of Kabupaten_Popup)(Menu.KabupatenToolStripMenuItem, "H5X")
+            SaveIncomplete(Of Kecamatan_Popup)(Menu.KecamatanToolStripMenuItem, "H5X")
+            SaveIncomplete(Of Desa_Popup)(Menu.DesaToolStripMenuItem, "H5X")
             ' A member needs a name and a relation, and the relation an index number first.
             OnDialog(Of Anggota_Keluarga_Popup)(Sub(f)
                 f.TNOMORINDEK.Text = "" : f.TNAMA.Text = ""
@@ -372,7 +372,7 @@ Public Class MasterDataTests
             Dim Empty = "Kode dan Nama Tidak Boleh Kosong"
             Assert.Equal({"Jabatan, Nip dan Nama Tidak Boleh Kosong", "Satuan, Kode dan Nama Tidak Boleh Kosong",
                           "Jenis Penyakit, Kode dan Nama Tidak Boleh Kosong", Empty, Empty, "Jenis Pekerjaan, Kode dan Nama Tidak Boleh Kosong",
-                          Empty, "Desa, Kode dan Nama Tidak Boleh Kosong", Empty, Empty, Empty, Empty,
+                          Empty, "Desa, Kode dan Nama Tidak Boleh Kosong", Empty, "Propinsi, " & Empty, "Kabupaten, " & Empty, "Kecamatan, " & Empty,
                           "Nomor indek masih kosong", "Lengkapi data dahulu",
                           "Lengkapi data dulu, dan password minimal 8 karakter", "Anda Bukan Petugas Poli"}, Messages)
         End Sub)

@@ -147,7 +147,7 @@ Public Class PatientTests
                 p.btnCariPasien.PerformClick()
                 Assert.Equal(Today, p.TTANGGALKUNJUNG.Value.Date)
                 Assert.Equal({"2023-7-14"}, Cells(p.ThisGridView).Select(Function(r) r(1)))
-                p.TREKAMMEDIS.Text = "RMPL1" : p.TKELUHAN.Text = "Kontrol"
+                p.TKELUHAN.Text = "Kontrol"
                 Pick(Of Poli_Klinik_Select_List)(p.btnCariPoliKlinik, "Poli KIA")
                 p.btnSave.PerformClick()
             End Sub)
@@ -161,6 +161,7 @@ Public Class PatientTests
                           "Kunjungan Sakit", "Umum", "Poli KIA", "Informal", "Pedagang", "Laki-laki", "Kepala Keluarga", "Kepala Rudi PL", "KKPL1",
                           "Sukamaju", "005", "006"}, Row.Skip(1).Take(22))
             Assert.Equal(" Rw", List.ThisGridView.Columns(22).HeaderText)
+            Assert.Contains("<td>Nomor Rekam Medis</td><td>RMPL1</td>", Post("karturawatjalan.php?aksi=karturawatjalan", "nomor", "PL1.01"))
 
             ' Edit shows both visits in the history; the earlier visit date stays.
             Messages.Clear()
