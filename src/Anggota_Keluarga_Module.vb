@@ -11,7 +11,7 @@ Module Anggota_Keluarga_Module
             CreateItemData.Add("page", CStr(ThisNumberPage))
             CreateItemData.Add("name", CStr(ThisSerach.Text.Trim))
             Dim ThisResultJson As Byte() = ThisAksesRole.UploadValues(uri, "POST", CreateItemData)
-            Dim ThisReadJson As String = System.Text.Encoding.ASCII.GetString(ThisResultJson)
+            Dim ThisReadJson As String = System.Text.Encoding.UTF8.GetString(ThisResultJson)
             Dim ThisResultPencarian As List(Of ThisAnggotaKeluargaField) = JSS.Deserialize(Of List(Of ThisAnggotaKeluargaField))(ThisReadJson)
             Dim ThisBind As New BindingSource
             ThisBind.DataSource = ThisResultPencarian

@@ -11,8 +11,7 @@ Public Class Compani_Popup
         ' of this POST.
         CreateItemData.Clear()
         Dim response As Byte() = ThisAksesRole.UploadValues(uri, "POST", CreateItemData)
-        ' ASCII turns bytes above 127 into '?', so non-ASCII characters in names arrive replaced.
-        response_data = System.Text.Encoding.ASCII.GetString(response)
+        response_data = System.Text.Encoding.UTF8.GetString(response)
         Dim compani_data As List(Of ThisCompaniField) = JSS.Deserialize(Of List(Of ThisCompaniField))(response_data)
 
         ' Only the first record is read; an empty list from the server throws here.

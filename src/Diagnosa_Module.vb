@@ -20,9 +20,7 @@ Module Diagnosa_Module
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             Dim result() As Byte = ThisAksesRole.UploadValues(url, "POST", CreateItemData)
-            ' ASCII decoding turns any byte above 127 into '?', so accented or other non-ASCII
-            ' diagnosis text will not come through as sent.
-            Dim ThisResult As String = System.Text.Encoding.ASCII.GetString(result)
+            Dim ThisResult As String = System.Text.Encoding.UTF8.GetString(result)
             Dim ThisData As List(Of ThisDiagnosaField) = JSS.Deserialize(Of List(Of ThisDiagnosaField))(ThisResult)
             Dim BS As BindingSource = New BindingSource
             BS.DataSource = ThisData
@@ -57,7 +55,7 @@ Module Diagnosa_Module
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             Dim result() As Byte = ThisAksesRole.UploadValues(url, "POST", CreateItemData)
-            Dim ThisResult As String = System.Text.Encoding.ASCII.GetString(result)
+            Dim ThisResult As String = System.Text.Encoding.UTF8.GetString(result)
             Dim ThisData As List(Of ThisDiagnosaField) = JSS.Deserialize(Of List(Of ThisDiagnosaField))(ThisResult)
             Dim BS As BindingSource = New BindingSource
             BS.DataSource = ThisData

@@ -9,9 +9,7 @@ Module Dorrezo_All_Pelaporan
         Try
             Dim ReturnedData As Byte()
             ReturnedData = ThisAksesRole.UploadValues(myUri, "POST", CreateItemData)
-            ' The reply is decoded as ASCII, so non-ASCII bytes do not come through as their
-            ' original characters.
-            Dim ReturnedString As String = Encoding.ASCII.GetString(ReturnedData)
+            Dim ReturnedString As String = Encoding.UTF8.GetString(ReturnedData)
             ThisBrowser.DocumentText = ReturnedString
             Frm.Cursor = Cursors.Default
         Catch ex As Exception

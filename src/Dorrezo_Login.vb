@@ -45,7 +45,7 @@ Module Dorrezo_Login
             CreateItemData.Add("user", TUSER.Text)
             CreateItemData.Add("pass", TPASS.Text)
             Dim Reply As Byte() = ThisAksesRole.UploadValues(New Uri(url), "POST", CreateItemData)
-            Dim ThisUser As List(Of ThisUserField) = JSS.Deserialize(Of List(Of ThisUserField))(System.Text.Encoding.ASCII.GetString(Reply))
+            Dim ThisUser As List(Of ThisUserField) = JSS.Deserialize(Of List(Of ThisUserField))(System.Text.Encoding.UTF8.GetString(Reply))
             Frm.Cursor = Cursors.Default
             If ThisUser Is Nothing OrElse ThisUser.Count = 0 Then
                 MsgBox("Username atau Password salah", MsgBoxStyle.Exclamation, ThisApplicationName)

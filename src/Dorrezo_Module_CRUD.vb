@@ -8,7 +8,7 @@ Module Dorrezo_Module_CRUD
     Private Function PostItemData(ByVal Frm As Form, ByVal url As String) As String
         Frm.Cursor = Cursors.WaitCursor
         Try
-            Return System.Text.Encoding.ASCII.GetString(ThisAksesRole.UploadValues(New Uri(url), "POST", CreateItemData)).Trim()
+            Return System.Text.Encoding.UTF8.GetString(ThisAksesRole.UploadValues(New Uri(url), "POST", CreateItemData)).Trim()
         Finally
             Frm.Cursor = Cursors.Default
         End Try
@@ -41,14 +41,18 @@ Module Dorrezo_Module_CRUD
 
     ''' <summary>
     ''' Deletes the selected row (its column-0 id) after the user confirms. With no row selected
-    ''' the read of the current cell throws to the caller.
+    ''' the read of the current cell throws to the caller; a failed post shows its own error.
     ''' </summary>
     Public Sub DeleteItemData(ByVal ThisGrid As DataGridView, ByVal url As String, ByVal Frm As Form)
         Dim ThisId As String = ThisGrid.Item(0, ThisGrid.CurrentCell.RowIndex).Value
         If MsgBox("Yakin data akan dihapus?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ThisApplicationName) <> MsgBoxResult.Yes Then Exit Sub
         CreateItemData.Clear()
         CreateItemData.Add("id", ThisId)
-        MsgBox(PostItemData(Frm, url), MsgBoxStyle.Information, ThisApplicationName)
+        Try
+            MsgBox(PostItemData(Frm, url), MsgBoxStyle.Information, ThisApplicationName)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, ThisApplicationName)
+        End Try
     End Sub
 
     Public Sub DeleteItemDetailWithoutNotificationItem(ByVal ThisId As String, ByVal url As String, ByVal Frm As Form)

@@ -51,7 +51,7 @@ Module Dorrezo_Module_Grid
             CreateItemData.Add("name", ThisSerach.Text.Trim())
             Dim ThisReply As Byte() = ThisAksesRole.UploadValues(New Uri("http://" & ThisServer & "/AppPuskesmasli/" & ThisPage), "POST", CreateItemData)
             Dim ThisBinding As New BindingSource
-            ThisBinding.DataSource = JSS.Deserialize(Of List(Of T))(System.Text.Encoding.ASCII.GetString(ThisReply))
+            ThisBinding.DataSource = JSS.Deserialize(Of List(Of T))(System.Text.Encoding.UTF8.GetString(ThisReply))
             ThisGrid.DataSource = ThisBinding
             CreateHeader(ThisGrid, ThisCount, NameOfColumns, SizeOfColumns)
             For Each C As Integer In HiddenColumns

@@ -12,7 +12,7 @@ Module Kartu_Keluarga_Module
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             Dim Response As Byte() = ThisAksesRole.UploadValues(Uri, "POST", CreateItemData)
-            ThisRespon = Encoding.ASCII.GetString(Response)
+            ThisRespon = Encoding.UTF8.GetString(Response)
             
             Dim ThisKodeSpesial As List(Of ThisKartuKeluargaField) = JSS.Deserialize(Of List(Of ThisKartuKeluargaField))(ThisRespon)
             Dim DataView As New BindingSource
@@ -44,7 +44,7 @@ Module Kartu_Keluarga_Module
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             Dim Response As Byte() = ThisAksesRole.UploadValues(Uri, "POST", CreateItemData)
-            ThisRespon = Encoding.ASCII.GetString(Response)
+            ThisRespon = Encoding.UTF8.GetString(Response)
             
             Dim ThisKodeSpesial As List(Of ThisAnggotaKeluargaField) = JSS.Deserialize(Of List(Of ThisAnggotaKeluargaField))(ThisRespon)
             Dim DataView As New BindingSource

@@ -1,25 +1,32 @@
 Public Class Kartu_Keluarga_Popup
 
     Private Sub btnCariPropinsi_Click(sender As System.Object, e As System.EventArgs) Handles btnCariPropinsi.Click
-        ' This overwrites "pasien baru", so after any lookup the save route depends on ThisFor
-        ' alone.
+        ' The caller's ThisforCRUD ("pasien baru" creates) comes back after the lookup.
+        Dim ThisforCRUDBefore As String = ThisforCRUD
         ThisforCRUD = "kartu keluarga"
         Propinsi_Select_List.ShowDialog()
+        ThisforCRUD = ThisforCRUDBefore
     End Sub
 
     Private Sub btnCariKabupaten_Click(sender As System.Object, e As System.EventArgs) Handles btnCariKabupaten.Click
+        Dim ThisforCRUDBefore As String = ThisforCRUD
         ThisforCRUD = "kartu keluarga"
         Kabupaten_Select_List.ShowDialog()
+        ThisforCRUD = ThisforCRUDBefore
     End Sub
 
     Private Sub btnCariKecamatan_Click(sender As System.Object, e As System.EventArgs) Handles btnCariKecamatan.Click
+        Dim ThisforCRUDBefore As String = ThisforCRUD
         ThisforCRUD = "kartu keluarga"
         Kecamatan_Select_List.ShowDialog()
+        ThisforCRUD = ThisforCRUDBefore
     End Sub
 
     Private Sub btnCariDesa_Click(sender As System.Object, e As System.EventArgs) Handles btnCariDesa.Click
+        Dim ThisforCRUDBefore As String = ThisforCRUD
         ThisforCRUD = "kartu keluarga"
         Desa_Select_List.ShowDialog()
+        ThisforCRUD = ThisforCRUDBefore
     End Sub
 
     Private Sub btnBuatNomorIndek_Click(sender As System.Object, e As System.EventArgs) Handles btnBuatNomorIndek.Click

@@ -72,6 +72,13 @@ Public Class Main_Menu
     End Sub
 
     ''' <summary>
+    ''' A screen taken out of PanelIsi is not shown again, so its resources are released.
+    ''' </summary>
+    Private Sub PanelIsi_ControlRemoved(sender As Object, e As System.Windows.Forms.ControlEventArgs) Handles PanelIsi.ControlRemoved
+        e.Control.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Every screen handler below follows the same steps: clear PanelIsi, embed a new form instance
     ''' and show it. Opening a screen again always creates a fresh instance.
     ''' </summary>

@@ -20,9 +20,7 @@ Module Obat_Module
             CreateItemData.Add("page", ThisNumberPage)
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             ThisHtmlNode = ThisAksesRole.UploadValues(ThisUri, "POST", CreateItemData)
-            ' ASCII decoding turns every byte above 127 into '?', so non-ASCII text in the reply
-            ' is altered.
-            ThisStr = System.Text.Encoding.ASCII.GetString(ThisHtmlNode)
+            ThisStr = System.Text.Encoding.UTF8.GetString(ThisHtmlNode)
             ThisList = JSS.Deserialize(Of List(Of ThisObatField))(ThisStr)
             ThisBs = New BindingSource
             ThisBs.DataSource = ThisList

@@ -13,9 +13,8 @@ Public Class Pasien_Baru_List
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' Set before the popup opens so it opens in edit mode.
         ThisFor = "edit"
-        ' Any exception in this block, including one from the dialog or the reload, shows the same
-        ' "select data first" message. With no current cell, CurrentCell is Nothing and the first
-        ' read throws.
+        ' With no current cell, CurrentCell is Nothing, the first read throws and the "select data
+        ' first" message is shown; any other exception in this block shows its own text.
         Try
             With Pasien_Baru_Popup
                 ' Column positions here must match the column order ThisLoadPasienBaru gives the
@@ -57,12 +56,13 @@ Public Class Pasien_Baru_List
             End With
             ThisLoadPasienBaru(ThisGridView, txtCari, Me)
         Catch ex As Exception
-            MsgBox("Pilih data dahulu", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
+            MsgBox(If(ThisGridView.CurrentCell Is Nothing, "Pilih data dahulu", ex.Message), MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
         End Try
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            ' If the delete throws, the reload is skipped and a "choose data" message is shown.
+            ' Without a current row the delete throws, the reload is skipped and a "choose data"
+            ' message is shown.
             DeleteItemData(ThisGridView, "http://" & Dorrezo_Login.ThisServer + "/AppPuskesmasli/pasien.php?aksi=delete", Me)
             ThisLoadPasienBaru(ThisGridView, txtCari, Me)
         Catch ex As Exception

@@ -8,7 +8,7 @@ Module Pasien_Baru_Module
             CreateItemData.Add("page", ThisNumberPage)
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
             Dim ue = ObjData
@@ -45,7 +45,7 @@ Module Pasien_Baru_Module
             CreateItemData.Clear()
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
             Dim ue = ObjData
@@ -81,7 +81,7 @@ Module Pasien_Baru_Module
         Try
 
             Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
             Dim ue = ObjData
@@ -117,7 +117,7 @@ Module Pasien_Baru_Module
         Try
 
             Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
             Dim ue = ObjData
@@ -153,7 +153,7 @@ Module Pasien_Baru_Module
         Try
 
             Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.ASCII.GetString(c)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
             Dim ue = ObjData

@@ -10,8 +10,8 @@ Public Class Pasien_Lama_List
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ThisFor = "edit"
-        ' Any exception while filling the popup, including having no current cell, ends here with
-        ' the "select data first" message, and the popup is not shown.
+        ' Any exception while filling the popup ends here and the popup is not shown: with no
+        ' current cell the "select data first" message, otherwise the exception's own text.
         Try
             With Pasien_Lama_Popup
                 ' Column 0 holds the record id and columns 23 to 32 hold lookup ids. These indexes
@@ -58,7 +58,7 @@ Public Class Pasien_Lama_List
             ' up.
             ThisLoadPasienLama(ThisGridView, txtCari, Me)
         Catch ex As Exception
-            MsgBox("Pilih data dahulu", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
+            MsgBox(If(ThisGridView.CurrentCell Is Nothing, "Pilih data dahulu", ex.Message), MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
         End Try
     End Sub
 
@@ -72,7 +72,7 @@ Public Class Pasien_Lama_List
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            ' If the delete or the reload fails, the user only sees the "select data" message.
+            ' Without a current row the delete throws and the "select data" message is shown.
             Call DeleteItemData(ThisGridView, "http://" & ThisServer & "/AppPuskesmasli/pasienlama.php?aksi=delete", Me)
             ThisLoadPasienLama(ThisGridView, txtCari, Me)
         Catch ex As Exception

@@ -15,7 +15,7 @@ Module Pasien_Lama_Module
             ' lands in the Catch.
             CreateItemData.Add("name", CStr(ThisSerach.Text.Trim))
             Dim ResponseByte = ThisAksesRole.UploadValues(uri, "POST", CreateItemData)
-            Dim ResponseString = System.Text.Encoding.ASCII.GetString(ResponseByte)
+            Dim ResponseString = System.Text.Encoding.UTF8.GetString(ResponseByte)
             Dim ThisList As List(Of ThisPasienLamaField) = JSS.Deserialize(Of List(Of ThisPasienLamaField))(ResponseString)
             Dim BindSource = New BindingSource()
             BindSource.DataSource = ThisList
@@ -48,7 +48,7 @@ Module Pasien_Lama_Module
             ' No page is sent here, so the whole history comes back in one response.
             CreateItemData.Add("name", CStr(ThisSerach.Text.Trim))
             Dim ResponseByte = ThisAksesRole.UploadValues(uri, "POST", CreateItemData)
-            Dim ResponseString = System.Text.Encoding.ASCII.GetString(ResponseByte)
+            Dim ResponseString = System.Text.Encoding.UTF8.GetString(ResponseByte)
             Dim ThisList As List(Of ThisHistoriPasienField) = JSS.Deserialize(Of List(Of ThisHistoriPasienField))(ResponseString)
             Dim BindSource = New BindingSource()
             BindSource.DataSource = ThisList

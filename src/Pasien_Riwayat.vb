@@ -16,7 +16,7 @@ Public Class Pasien_Riwayat
             ThisSubMenu.ShowDialog()
             ThisSubMenu = Nothing
         Catch ex As Exception
-            MsgBox("Pilih data dulu", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
+            MsgBox(If(ThisGridView.CurrentCell Is Nothing, "Pilih data dulu", ex.Message), MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
         End Try
     End Sub
 End Class

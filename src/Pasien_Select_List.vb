@@ -45,9 +45,9 @@ Public Class Pasien_Select_List
     ''' <summary>
     ''' Copies the current row into the form that ThisforCRUD names, by column position. The indexes
     ''' must match the column order the loaders give the grid; moving a column fills fields with the
-    ''' wrong data without any error. Any exception, including having no current cell, shows the
-    ''' message and leaves this dialog open. If ThisforCRUD matches no branch, nothing is copied and
-    ''' the dialog just closes.
+    ''' wrong data without any error. Any exception shows the "select first" message, or its own
+    ''' text when a row is current, and leaves this dialog open. If ThisforCRUD matches no branch,
+    ''' nothing is copied and the dialog just closes.
     ''' </summary>
     Private Sub btnSelect_Click(sender As System.Object, e As System.EventArgs) Handles btnSelect.Click
         Try
@@ -137,7 +137,7 @@ Public Class Pasien_Select_List
             ' Reached only when every copy above succeeded.
             Close()
         Catch ex As Exception
-            MsgBox("Pilih data dahulu", vbOKOnly + vbInformation, "Sistem Informasi Manajemen Puskesmas")
+            MsgBox(If(ThisGridView.CurrentCell Is Nothing, "Pilih data dahulu", ex.Message), vbOKOnly + vbInformation, "Sistem Informasi Manajemen Puskesmas")
         End Try
         
     End Sub

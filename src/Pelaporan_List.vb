@@ -125,14 +125,13 @@ Public Class Pelaporan_List
     End Sub
 
     Private Sub btnTampilkan_Click(sender As Object, e As EventArgs) Handles btnTampilkan.Click
-        ' Only emptiness is checked. The year is passed on exactly as typed, and a month typed
-        ' into the box is accepted as long as it is not blank.
+        ' The year is passed on exactly as typed; the month must be one of the list's names.
         If CMBBULAN.Text = "" Or TTAHUN.Text = "" Then
             MsgBox("Bulan dan tahun tidak boleh kosong", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
         Else
-            ' Maps the month name to its number, for example "Oktober" to "10". If the text
-            ' matches none of the names, ThisNumberMonth keeps the value from the previous run,
-            ' which is Nothing before any match.
+            ' Maps the month name to its number, for example "Oktober" to "10". Text that matches
+            ' none of the names gets a message and loads nothing.
+            ThisNumberMonth = ""
             If CMBBULAN.Text = "Januari" Then
                 ThisNumberMonth = "1"
             ElseIf CMBBULAN.Text = "Febuari" Then
@@ -157,6 +156,10 @@ Public Class Pelaporan_List
                 ThisNumberMonth = "11"
             ElseIf CMBBULAN.Text = "Desember" Then
                 ThisNumberMonth = "12"
+            End If
+            If ThisNumberMonth = "" Then
+                MsgBox("Pilih bulan dari daftar", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
+                Exit Sub
             End If
             ' Picks the report from ThisParam and reloads it with the chosen month and year. The
             ' URL in each branch is the same as the one in the matching button handler, so a

@@ -73,7 +73,7 @@ Public Class Pelayanan_List
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        ' A failure in the delete or in the reload shows the same "select data" message.
+        ' Without a current row the delete throws and the "select data" message is shown.
         Try
             Call DeleteItemData(ThisGridView, "http://" & ThisServer & "/AppPuskesmasli/pelayanan.php?aksi=delete", Me)
 
@@ -106,13 +106,25 @@ Public Class Pelayanan_List
     End Sub
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
+        ' Clinic staff have one unpaged list of their clinic's day.
+        If ThisPoliKlinikParam <> "" And ThisHakAksesParam = "Petugas Poli" Then Exit Sub
         ThisNumberGrid = ThisNumberGrid + 100
         ThisNumberPage = ThisNumberPage + 1
         Call ThisLoadPelayanan(ThisGridView, txtCari, Me)
     End Sub
 
     Private Sub txtCari_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCari.TextChanged
-        If txtCari.Text <> "" Then
+        ' A search starts again at page 1; clinic staff search their clinic's day by patient name.
+        ThisNumberGrid = 1
+        ThisNumberPage = 1
+        If ThisPoliKlinikParam <> "" And ThisHakAksesParam = "Petugas Poli" Then
+            Call CreateItemData.Clear()
+            Call CreateItemData.Add("filter", "nama")
+            Call CreateItemData.Add("param", txtCari.Text)
+            Call CreateItemData.Add("tanggal", ThisDate)
+            Call CreateItemData.Add("poliklinikid", ThisPoliKlinikParam)
+            Call ThisLoadPelayananFilter(ThisGridView, Me)
+        ElseIf txtCari.Text <> "" Then
             Call ThisLoadPelayanan(ThisGridView, txtCari, Me)
         Else
             Call ThisLoadPelayanan(ThisGridView, txtCari, Me)

@@ -9,7 +9,7 @@ Module Pelayanan_Module
             CreateItemData.Add("page", ThisNumberPage)
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.ASCII.GetString(ThisResult)
+            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
             Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJasonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
@@ -30,7 +30,7 @@ Module Pelayanan_Module
             CreateItemData.Clear()
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.ASCII.GetString(ThisResult)
+            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
             Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisDetailPelayananField))(ThisJasonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
@@ -48,7 +48,7 @@ Module Pelayanan_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.ASCII.GetString(ThisResult)
+            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
             Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJasonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
@@ -67,7 +67,7 @@ Module Pelayanan_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.ASCII.GetString(ThisResult)
+            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
             Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJasonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
@@ -86,7 +86,7 @@ Module Pelayanan_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.ASCII.GetString(ThisResult)
+            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
             Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJasonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
@@ -107,7 +107,7 @@ Module Pelayanan_Module
             CreateItemData.Clear()
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.ASCII.GetString(ThisResult)
+            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
             Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananHistoriField))(ThisJasonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize

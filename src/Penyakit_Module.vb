@@ -19,7 +19,7 @@ Module Penyakit_Module
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             Dim myDataArray As Byte() = ThisAksesRole.UploadValues(myUri, "POST", CreateItemData)
-            Dim myContent As String = System.Text.ASCIIEncoding.ASCII.GetString(myDataArray)
+            Dim myContent As String = System.Text.Encoding.UTF8.GetString(myDataArray)
             Dim sData As List(Of ThisPenyakitField) = JSS.Deserialize(Of List(Of ThisPenyakitField))(myContent)
 
             Dim bsItemData As New BindingSource

@@ -16,7 +16,7 @@ Module Rawat_Inap_Module
             CreateItemData.Add("page", ThisNumberPage)
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ResponseApi = ThisAksesRole.UploadValues(ThisUri, "POST", CreateItemData)
-            Dim ResponseString As String = System.Text.Encoding.ASCII.GetString(ResponseApi)
+            Dim ResponseString As String = System.Text.Encoding.UTF8.GetString(ResponseApi)
             Dim ThisListRetrive As List(Of ThisPasienRawatInapField) = JSS.Deserialize(Of List(Of ThisPasienRawatInapField))(ResponseString)
             Dim ThisSource As New BindingSource
             ThisSource.DataSource = ThisListRetrive
@@ -51,7 +51,7 @@ Module Rawat_Inap_Module
             CreateItemData.Clear()
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ResponseApi = ThisAksesRole.UploadValues(ThisUri, "POST", CreateItemData)
-            Dim ResponseString As String = System.Text.Encoding.ASCII.GetString(ResponseApi)
+            Dim ResponseString As String = System.Text.Encoding.UTF8.GetString(ResponseApi)
             Dim ThisListRetrive As List(Of ThisDetailItemRawatInapField) = JSS.Deserialize(Of List(Of ThisDetailItemRawatInapField))(ResponseString)
             Dim ThisSource As New BindingSource
             ThisSource.DataSource = ThisListRetrive

@@ -19,8 +19,7 @@ Module Resep_Pasien_Module
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             ThisData = ThisAksesRole.UploadValues(ThisLink, "POST", CreateItemData)
-            ' The reply is decoded as ASCII, so any non-ASCII byte becomes '?'.
-            ThisResult = Encoding.ASCII.GetString(ThisData)
+            ThisResult = Encoding.UTF8.GetString(ThisData)
             ThisField = JSS.Deserialize(Of System.Collections.Generic.List(Of ThisDetailResepField))(ThisResult)
 
             bsData = New BindingSource()
@@ -53,7 +52,7 @@ Module Resep_Pasien_Module
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             ThisData = ThisAksesRole.UploadValues(ThisLink, "POST", CreateItemData)
-            ThisResult = Encoding.ASCII.GetString(ThisData)
+            ThisResult = Encoding.UTF8.GetString(ThisData)
             ThisField = JSS.Deserialize(Of System.Collections.Generic.List(Of ThisResepField))(ThisResult)
 
             bsData = New BindingSource()

@@ -24,9 +24,10 @@ Public Class Rujuakan_BPJS_Popup
         If TNAMAPASIEN.Text = "" Or TNAMADOKTER.Text = "" Or TPOLIKLINIK.Text = "" Or TDIAGNOSA.Text = "" Then
             MsgBox("Lengkapi data dahulu!", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
         Else
-            ' Each pair starts with "&" since it follows "aksi=bpjs". ThisPegawaiId goes out as
-            ' both dokterid and pegawaiid.
-            param = "&pasienid=" & ThisPasienId & "&nomorrujuk=" & TNOMORRUJUKAN.Text & "&rumahsakit=" & TRUMAHSAKIT.Text & "&diagnosaid=" & ThisDiagnosaId & "&poliklinikid=" & ThisPoliRujukanId & "&keterangan=" & TTERAPI.Text & "&dokterid=" & ThisPegawaiId & "&nomorbpjs=" & TNOMORBPJS.Text & "&umur=" & TUMUR.Text & "&namapasien=" & TNAMAPASIEN.Text & "&namadokter=" & TNAMADOKTER.Text & "&namapoliklinik=" & TPOLIKLINIK.Text & "&namadiagnosa=" & TDIAGNOSA.Text & "&pegawaiid=" & ThisPegawaiId
+            ' Each pair starts with "&" since it follows "aksi=bpjs". Free text is escaped so '&',
+            ' '#' or '=' cannot break the query string; the ids are appended as they stand.
+            ' ThisPegawaiId goes out as both dokterid and pegawaiid.
+            param = "&pasienid=" & ThisPasienId & "&nomorrujuk=" & Uri.EscapeDataString(TNOMORRUJUKAN.Text) & "&rumahsakit=" & Uri.EscapeDataString(TRUMAHSAKIT.Text) & "&diagnosaid=" & ThisDiagnosaId & "&poliklinikid=" & ThisPoliRujukanId & "&keterangan=" & Uri.EscapeDataString(TTERAPI.Text) & "&dokterid=" & ThisPegawaiId & "&nomorbpjs=" & Uri.EscapeDataString(TNOMORBPJS.Text) & "&umur=" & Uri.EscapeDataString(TUMUR.Text) & "&namapasien=" & Uri.EscapeDataString(TNAMAPASIEN.Text) & "&namadokter=" & Uri.EscapeDataString(TNAMADOKTER.Text) & "&namapoliklinik=" & Uri.EscapeDataString(TPOLIKLINIK.Text) & "&namadiagnosa=" & Uri.EscapeDataString(TDIAGNOSA.Text) & "&pegawaiid=" & ThisPegawaiId
             With Rujukan_Preview
                 ' Navigate must run before ShowDialog, because ShowDialog blocks until the preview
                 ' closes.

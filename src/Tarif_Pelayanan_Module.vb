@@ -13,7 +13,7 @@ Module Tarif_Pelayanan_Module
             'download data
             CreateItemData.Add("name", ThisSerach.Text.Trim())
             Dim sResponse As Byte() = ThisAksesRole.UploadValues(DTAKSES, "POST", CreateItemData)
-            Dim sResponseLanguages As String = System.Text.Encoding.ASCII.GetString(sResponse)
+            Dim sResponseLanguages As String = System.Text.Encoding.UTF8.GetString(sResponse)
             Dim Data As List(Of ThisTarifPelayananField) = JSS.Deserialize(Of List(Of ThisTarifPelayananField))(sResponseLanguages)
             Dim bs As New BindingSource()
             bs.DataSource = Data

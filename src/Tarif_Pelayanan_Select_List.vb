@@ -27,16 +27,18 @@ Public Class Tarif_Pelayanan_Select_List
         ' picker stays open.
         Try
             'insert tarif pelayanan detail pelayanan
-            With Pelayanan_Detail_Popup
-                ' Columns 0, 2 and 6 are read as tariff id, service name and price, so they must
-                ' stay in step with the grid's column order.
-                ThisTarifPelayanaId = ThisGridView.Item(0, ThisGridView.CurrentCell.RowIndex).Value
-                .TPELAYANAN.Text = ThisGridView.Item(2, ThisGridView.CurrentCell.RowIndex).Value
-                .THARGAPELAYANAN.Text = ThisGridView.Item(6, ThisGridView.CurrentCell.RowIndex).Value
-            End With
+            If ThisforCRUD <> "item rawat inap" Then
+                With Pelayanan_Detail_Popup
+                    ' Columns 0, 2 and 6 are read as tariff id, service name and price, so they must
+                    ' stay in step with the grid's column order.
+                    ThisTarifPelayanaId = ThisGridView.Item(0, ThisGridView.CurrentCell.RowIndex).Value
+                    .TPELAYANAN.Text = ThisGridView.Item(2, ThisGridView.CurrentCell.RowIndex).Value
+                    .THARGAPELAYANAN.Text = ThisGridView.Item(6, ThisGridView.CurrentCell.RowIndex).Value
+                End With
+            End If
 
-             ' The service-detail form is always filled, and the inpatient-item form is filled as
-             ' well only in this mode.
+             ' The inpatient-item form is filled only in this mode, the service-detail form in any
+             ' other.
              If ThisforCRUD = "item rawat inap" Then
                  'insert tarif pelayanan item rawat inap
                 With Rawat_Inap_Item

@@ -18,8 +18,7 @@ Module User_Module
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             Dim ThisArrayData As Byte() = ThisAksesRole.UploadValues(ThisLink, "POST", CreateItemData)
-            ' ASCII decoding turns any reply byte above 127 into '?' before the JSON is parsed.
-            Dim ThisResultData As String = System.Text.Encoding.ASCII.GetString(ThisArrayData)
+            Dim ThisResultData As String = System.Text.Encoding.UTF8.GetString(ThisArrayData)
 
             Dim ThisObjectData = JSS.Deserialize(Of List(Of ThisUserField))(ThisResultData)
 

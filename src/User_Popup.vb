@@ -8,7 +8,7 @@ Public Class User_Popup
     End Sub
 
     Private Sub btnCariPoliKlinik_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCariPoliKlinik.Click
-        If CMBHAK.Text = "" Or CMBHAK.Text = "Administrator" Then
+        If CMBHAK.Text <> "Petugas Poli" Then
             MsgBox("Anda Bukan Petugas Poli", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
             Exit Sub
         End If

@@ -77,17 +77,25 @@ Public Class PatientTests
             Assert.False(List.ThisGridView.Columns.Cast(Of DataGridViewColumn)().Skip(22).Any(Function(c) c.Visible))
 
             ' Edit: the popup gets the row; the changed clinic and complaint come back, the rest stays.
+            ' A family card made while editing, with a region picked, is a new card.
             Messages.Clear()
             List.ThisGridView.CurrentCell = List.ThisGridView(1, 0)
             OnDialog(Of Pasien_Baru_Popup)(Sub(p)
                 Assert.Equal("PB1.02", p.TNOMORINDEK.Text)
+                OnDialog(Of Kartu_Keluarga_Popup)(Sub(k)
+                    Pick(Of Desa_Select_List)(k.btnCariDesa, "Sukajadi")
+                    k.TNOMORKARTUKELUARGA.Text = "KKPB2" : k.TNOMORINDEK.Text = "PB2" : k.TNAMAKEPALAKELUARGA.Text = "Budi PB"
+                    k.btnSave.PerformClick()
+                End Sub)
+                p.btnBuatKartuKeluarga.PerformClick()
                 Pick(Of Poli_Klinik_Select_List)(p.btnCariPoliKlinik, "Poli Umum")
                 p.TKELUHAN.Text = "Batuk"
                 p.btnSave.PerformClick()
             End Sub)
             List.btnEdit.PerformClick()
             Dim Edited = Cells(List.ThisGridView).Single()
-            Assert.Equal({"Data berhasil diubah"}, Messages)
+            Assert.Equal({"Data berhasil disimpan", "Data berhasil diubah"}, Messages)
+            Assert.Equal({"KKPB1|Ahmad PB", "KKPB2|Budi PB"}, JSS.Deserialize(Of List(Of ThisKartuKeluargaField))(Post("kartukeluarga.php?aksi=view", "name", "KKPB")).Select(Function(c) c.kartu_keluarga_nomor & "|" & c.kartu_keluarga_nama_kepala))
             Assert.Equal({"Batuk", "Poli Umum", "1"}, {Edited(7), Edited(12), Edited(29)})
             Assert.Equal(Row.Where(Function(c, i) i <> 7 AndAlso i <> 12 AndAlso i <> 29), Edited.Where(Function(c, i) i <> 7 AndAlso i <> 12 AndAlso i <> 29))
 
@@ -126,6 +134,7 @@ Public Class PatientTests
         NewPatient("PL1", "Rudi PL", "2023-7-14")
         NewPatient("PL2", "Wati PL", "2023-7-14", "3")
         NewPatient("PL3", "Rudi PL Lain", "2023-7-15")
+        Post("pasien.php?aksi=create", "nomorindek", "PL4.01", "namalengkap", "Tanpa Lahir", "tanggalkunjung", "2023-7-14")
         Run(Sub()
             Dim List = Open(Of Pasien_Lama_List)(Function(m) m.btnPasienLama)
             Dim Found As New List(Of String)
@@ -135,6 +144,11 @@ Public Class PatientTests
                     ' The calendar picks the day; each filter stays on it.
                     s.ThisCalendar.SetDate(New Date(2023, 7, 14))
                     Found.Add(Names(s.ThisGridView))
+                    ' A row without a birth date can't be copied; the error says why and the list stays.
+                    Choose(s, "Tanpa Lahir", 3)
+                    s.btnSelect.PerformClick()
+                    Found.Add(s.Visible & "|" & Messages.Single())
+                    Messages.Clear()
                     s.TNAMAPASIEN.Text = "Rudi PL"
                     Found.Add(Names(s.ThisGridView))
                     s.TDESA.Text = "Tambak"
@@ -152,7 +166,7 @@ Public Class PatientTests
                 p.btnSave.PerformClick()
             End Sub)
             List.btnAdd.PerformClick()
-            Assert.Equal({"Rudi PL,Wati PL", "Rudi PL", "Wati PL", "Rudi PL"}, Found)
+            Assert.Equal({"Rudi PL,Wati PL", "True|Conversion from string """" to type 'Date' is not valid.", "Rudi PL", "Wati PL", "Rudi PL"}, Found)
             Assert.Equal({"Data berhasil disimpan"}, Messages)
             List.txtCari.Text = "PL1.01"
             Dim Row = Cells(List.ThisGridView).Single()

@@ -110,13 +110,15 @@ Public Class ReportTests
                 Assert.Equal({"bulan", "3", "tahun", "1997"}, Posted())
                 Assert.Equal(0, Count(Post("laporankunjungan.php?aksi=laporankunjungan", Posted()), "Jumlah"))
                 Assert.Empty(Messages)
-                ' An empty month or year gets its message and posts nothing.
+                ' An empty month or year, or a month not in the list, gets its message and posts nothing.
                 F.CMBBULAN.Text = ""
+                F.btnTampilkan.PerformClick()
+                F.CMBBULAN.Text = "Februari"
                 F.btnTampilkan.PerformClick()
                 F.CMBBULAN.Text = "Maret"
                 F.TTAHUN.Text = ""
                 F.btnTampilkan.PerformClick()
-                Assert.Equal({"Bulan dan tahun tidak boleh kosong", "Bulan dan tahun tidak boleh kosong"}, Messages)
+                Assert.Equal({"Bulan dan tahun tidak boleh kosong", "Pilih bulan dari daftar", "Bulan dan tahun tidak boleh kosong"}, Messages)
                 Assert.Equal({"bulan", "3", "tahun", "1997"}, Posted())
                 F.Dispose()
             End Sub)

@@ -87,15 +87,23 @@ Public Class ServiceTests
         Post("user.php?aksi=create", "user", "svbpoli", "pass", "svbpoli123", "hak", "Petugas Poli", "poliklinikid", "2")
         Run(Sub()
             Dim Menu = LoginAs("svbpoli", "svbpoli123")
-            Dim Dash = CType(Menu.PanelIsi.Controls(0), Dashboard_List).ThisGridView
+            ' A screen left for another is disposed, so the dashboard is read before.
+            Dim Shown = {Cells(CType(Menu.PanelIsi.Controls(0), Dashboard_List).ThisGridView), Nothing}
             Menu.btnRegistrasiPelayanan.PerformClick()
-            Dim List = CType(Menu.PanelIsi.Controls(0), Pelayanan_List).ThisGridView
-            For Each Grid In {Dash, List}
-                Assert.Contains("Tono SVB", Names(Grid))
-                Assert.All(Cells(Grid), Sub(r) Assert.Equal("Poli Gigi", r(10)))
+            Dim Own = CType(Menu.PanelIsi.Controls(0), Pelayanan_List)
+            Dim List = Own.ThisGridView
+            Shown(1) = Cells(List)
+            For Each Rows In Shown
+                Assert.Contains("Tono SVB", Rows.Select(Function(r) r(3)))
+                Assert.All(Rows, Sub(r) Assert.Equal("Poli Gigi", r(10)))
             Next
+            ' Their search and the page buttons stay on their clinic.
+            Own.txtCari.Text = "SVB"
+            Assert.Equal({"Tono SVB"}, Names(List))
+            Own.btnNext.PerformClick()
+            Assert.Equal({"Tono SVB"}, Names(List))
             Menu = LoginAs("admin", "admin12345")
-            Dash = CType(Menu.PanelIsi.Controls(0), Dashboard_List).ThisGridView
+            Dim Dash = CType(Menu.PanelIsi.Controls(0), Dashboard_List).ThisGridView
             Assert.Contains("Sari SVB", Names(Dash))
             Assert.Contains("Tono SVB", Names(Dash))
             Menu.btnRegistrasiPelayanan.PerformClick()
@@ -283,7 +291,7 @@ Public Class ServiceTests
                     Pick(Of Diagnosa_Select_List)(b.btnCariDiagnosa, "ISPA")
                     Pick(Of Poli_Klinik_Select_List)(b.btnCariPoli, "Poli Gigi")
                     Pick(Of Dokter_Select_List)(b.btnCariDokter, "drg. Siti Aminah")
-                    b.TNOMORBPJS.Text = "0001234567" : b.TNOMORRUJUKAN.Text = "BP1" : b.TRUMAHSAKIT.Text = "RSUD SVH" : b.TTERAPI.Text = "Kontrol"
+                    b.TNOMORBPJS.Text = "0001234567" : b.TNOMORRUJUKAN.Text = "BP1" : b.TRUMAHSAKIT.Text = "RSUD SVH & Anak" : b.TTERAPI.Text = "Kontrol #2"
                     OnDialog(Of Rujukan_Preview)(Sub(v) Url = LetterUrl(b, "suratrujukanbpjs.php?aksi=bpjs"))
                     b.btnPreview.PerformClick()
                 End Sub)
@@ -292,16 +300,16 @@ Public Class ServiceTests
             Menu.btnDetailPelayanan.PerformClick()
             Assert.Equal({"Pilih data pasien dahulu", "Lengkapi data dahulu!"}, Messages)
             Assert.Equal("Eko SVH|34|dr. Budi Santoso|", Prefilled)
-            For Each Part In {"&nomorrujuk=BP1&rumahsakit=RSUD SVH&diagnosaid=3&poliklinikid=2&keterangan=Kontrol&dokterid=2&nomorbpjs=0001234567&umur=34", "&pegawaiid=2"}
+            For Each Part In {"&nomorrujuk=BP1&rumahsakit=RSUD%20SVH%20%26%20Anak&diagnosaid=3&poliklinikid=2&keterangan=Kontrol%20%232&dokterid=2&nomorbpjs=0001234567&umur=34", "&pegawaiid=2"}
                 Assert.Contains(Part, Url)
             Next
             Using Client As New Net.WebClient
                 Dim Page = Client.DownloadString(Url)
-                For Each Part In {"SURAT RUJUKAN BPJS", "Nomor: BP1", "Poli Gigi RSUD SVH", "Eko SVH", "0001234567", "ISPA", "Kontrol", "drg. Siti Aminah"}
+                For Each Part In {"SURAT RUJUKAN BPJS", "Nomor: BP1", "Poli Gigi RSUD SVH &amp; Anak", "Eko SVH", "0001234567", "ISPA", "Kontrol #2", "drg. Siti Aminah"}
                     Assert.Contains(Part, Page)
                 Next
             End Using
-            Assert.Contains("<td>RSUD SVH</td><td>1</td>", Post("laporanrujukan.php?aksi=laporan", "bulan", Format(Now, "%M"), "tahun", Format(Now, "yyyy")))
+            Assert.Contains("<td>RSUD SVH &amp; Anak</td><td>1</td>", Post("laporanrujukan.php?aksi=laporan", "bulan", Format(Now, "%M"), "tahun", Format(Now, "yyyy")))
         End Sub)
     End Sub
 End Class
