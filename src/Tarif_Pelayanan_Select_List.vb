@@ -35,18 +35,16 @@ Public Class Tarif_Pelayanan_Select_List
                     .TPELAYANAN.Text = ThisGridView.Item(2, ThisGridView.CurrentCell.RowIndex).Value
                     .THARGAPELAYANAN.Text = ThisGridView.Item(6, ThisGridView.CurrentCell.RowIndex).Value
                 End With
-            End If
-
-             ' The inpatient-item form is filled only in this mode, the service-detail form in any
-             ' other.
-             If ThisforCRUD = "item rawat inap" Then
-                 'insert tarif pelayanan item rawat inap
+            Else
+                ' The inpatient-item form is filled only in this mode, the service-detail form in
+                ' any other.
+                'insert tarif pelayanan item rawat inap
                 With Rawat_Inap_Item
                     ThisTarifPelayanaId = ThisGridView.Item(0, ThisGridView.CurrentCell.RowIndex).Value
                     .TPELAYANAN.Text = ThisGridView.Item(2, ThisGridView.CurrentCell.RowIndex).Value
                     .THARGAPELAYANAN.Text = ThisGridView.Item(6, ThisGridView.CurrentCell.RowIndex).Value
                 End With
-             End If
+            End If
         Me.Close()
         Catch ex As Exception
             MsgBox("Pilih data dahulu", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
