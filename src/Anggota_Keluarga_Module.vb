@@ -8,8 +8,8 @@ Module Anggota_Keluarga_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
             CreateItemData.Clear()
-            CreateItemData.Add("page", CStr(ThisNumberPage))
-            CreateItemData.Add("name", CStr(ThisSerach.Text.Trim))
+            CreateItemData.Add("page", ThisNumberPage)
+            CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ThisResultJson As Byte() = ThisAksesRole.UploadValues(uri, "POST", CreateItemData)
             Dim ThisReadJson As String = System.Text.Encoding.UTF8.GetString(ThisResultJson)
             Dim ThisResultPencarian As List(Of ThisAnggotaKeluargaField) = JSS.Deserialize(Of List(Of ThisAnggotaKeluargaField))(ThisReadJson)

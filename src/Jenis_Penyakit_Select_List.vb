@@ -18,8 +18,8 @@ Public Class Jenis_Penyakit_Select_List
             With Penyakit_Popup
                 ' Column 0 holds the id, column 2 the name. With no current row, CurrentCell is
                 ' Nothing and the catch shows the pick-first message.
-                ThisJenisPenyakitId = CStr(ThisGridView.Item(0, ThisGridView.CurrentCell.RowIndex).Value)
-                .TJENISPENYAKIT.Text = CStr(ThisGridView.Item(2, ThisGridView.CurrentCell.RowIndex).Value)
+                ThisJenisPenyakitId = ThisGridView.Item(0, ThisGridView.CurrentCell.RowIndex).Value
+                .TJENISPENYAKIT.Text = ThisGridView.Item(2, ThisGridView.CurrentCell.RowIndex).Value
             End With
             ' Closes only after both values are copied to the disease window.
             Me.Close()

@@ -10,10 +10,10 @@ Module Pasien_Lama_Module
             ' CreateItemData is shared between requests, and Add on an existing key appends rather
             ' than replaces, so without this a second load would send "page" as "1,2".
             CreateItemData.Clear()
-            CreateItemData.Add("page", CStr(ThisNumberPage))
+            CreateItemData.Add("page", ThisNumberPage)
             ' ThisSerach is late-bound; an object without a Text property fails at run time and
             ' lands in the Catch.
-            CreateItemData.Add("name", CStr(ThisSerach.Text.Trim))
+            CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ResponseByte = ThisAksesRole.UploadValues(uri, "POST", CreateItemData)
             Dim ResponseString = System.Text.Encoding.UTF8.GetString(ResponseByte)
             Dim ThisList As List(Of ThisPasienLamaField) = JSS.Deserialize(Of List(Of ThisPasienLamaField))(ResponseString)
@@ -46,7 +46,7 @@ Module Pasien_Lama_Module
         Try
             CreateItemData.Clear()
             ' No page is sent here, so the whole history comes back in one response.
-            CreateItemData.Add("name", CStr(ThisSerach.Text.Trim))
+            CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ResponseByte = ThisAksesRole.UploadValues(uri, "POST", CreateItemData)
             Dim ResponseString = System.Text.Encoding.UTF8.GetString(ResponseByte)
             Dim ThisList As List(Of ThisHistoriPasienField) = JSS.Deserialize(Of List(Of ThisHistoriPasienField))(ResponseString)

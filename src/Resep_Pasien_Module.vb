@@ -48,7 +48,7 @@ Module Resep_Pasien_Module
             CreateItemData.Clear()
             ' The current page number is sent, so the server decides which slice of results comes
             ' back.
-            CreateItemData.Add("page", CStr(ThisNumberPage))
+            CreateItemData.Add("page", ThisNumberPage)
             CreateItemData.Add("name", ThisSerach.Text.Trim)
 
             ThisData = ThisAksesRole.UploadValues(ThisLink, "POST", CreateItemData)
