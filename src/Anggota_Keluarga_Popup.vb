@@ -17,8 +17,7 @@ Public Class Anggota_Keluarga_Popup
         ' TNOMORINDEK is read-only, so only code fills it; the relationship list stays closed
         ' until it is set.
         If TNOMORINDEK.Text = "" Then
-            ' 64 + 0 shows an information icon with only an OK button.
-            MsgBox("Nomor indek masih kosong", 64 + 0, "Sistem Informasi Manajemen Puskesmas")
+            MsgBox("Nomor indek masih kosong", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
         Else
             Dorrezo_AllVariabel.ThisforCRUD = "anggota"
             Hubungan_Keluarga_Select_List.ShowDialog()
@@ -30,7 +29,7 @@ Public Class Anggota_Keluarga_Popup
         ' Only name and relationship are checked; every other field may be sent as an empty
         ' string.
         If TNAMA.Text = "" Or TSTATUSHUBUNGAN.Text = "" Then
-            MsgBox("Lengkapi data dahulu", 64 + 0, "Sistem Informasi Manajemen Puskesmas")
+            MsgBox("Lengkapi data dahulu", MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
         Else
 
             '' conver to Date
