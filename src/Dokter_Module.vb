@@ -13,8 +13,8 @@ Module Dokter_Module
             ' requests.
             CreateItemData.Clear()
             CreateItemData.Add("name", ThisSerach.Text.Trim())
-            Dim getItems As Byte() = ThisAksesRole.UploadValues(url, "POST", CreateItemData)
-            Dim JSON As String = System.Text.Encoding.UTF8.GetString(getItems)
+            Dim ThisReply As Byte() = ThisAksesRole.UploadValues(url, "POST", CreateItemData)
+            Dim JSON As String = System.Text.Encoding.UTF8.GetString(ThisReply)
             Dim ThisDeserialisasi As List(Of ThisDokterField) = JSS.Deserialize(Of List(Of ThisDokterField))(JSON)
             Dim ThisBinding As BindingSource = New BindingSource
             ThisBinding.DataSource = ThisDeserialisasi

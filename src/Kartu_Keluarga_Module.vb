@@ -14,10 +14,10 @@ Module Kartu_Keluarga_Module
             Dim Response As Byte() = ThisAksesRole.UploadValues(Uri, "POST", CreateItemData)
             ThisRespon = Encoding.UTF8.GetString(Response)
             
-            Dim ThisKodeSpesial As List(Of ThisKartuKeluargaField) = JSS.Deserialize(Of List(Of ThisKartuKeluargaField))(ThisRespon)
-            Dim DataView As New BindingSource
-            DataView.DataSource = ThisKodeSpesial
-            ThisGrid.DataSource = DataView
+            Dim ThisList As List(Of ThisKartuKeluargaField) = JSS.Deserialize(Of List(Of ThisKartuKeluargaField))(ThisRespon)
+            Dim ThisBind As New BindingSource
+            ThisBind.DataSource = ThisList
+            ThisGrid.DataSource = ThisBind
 
             CreateHeader(ThisGrid, 14, "id,Nomor Kartu Keluarga,Nomor indek,Nama Kepala Keluarga,Kode Pos, Desa,Rt,Rw,Kecamatan,Kabupaten,Propinsi,id,id,id,id", "10,150,200,200,200,200,200,200,200,200,200,10,10,10,10")
             ThisHiddenColumn(ThisGrid, 11)
@@ -46,10 +46,10 @@ Module Kartu_Keluarga_Module
             Dim Response As Byte() = ThisAksesRole.UploadValues(Uri, "POST", CreateItemData)
             ThisRespon = Encoding.UTF8.GetString(Response)
             
-            Dim ThisKodeSpesial As List(Of ThisAnggotaKeluargaField) = JSS.Deserialize(Of List(Of ThisAnggotaKeluargaField))(ThisRespon)
-            Dim DataView As New BindingSource
-            DataView.DataSource = ThisKodeSpesial
-            ThisGrid.DataSource = DataView
+            Dim ThisList As List(Of ThisAnggotaKeluargaField) = JSS.Deserialize(Of List(Of ThisAnggotaKeluargaField))(ThisRespon)
+            Dim ThisBind As New BindingSource
+            ThisBind.DataSource = ThisList
+            ThisGrid.DataSource = ThisBind
 
             CreateHeader(ThisGrid, 15, "id,Nomor Kartu Keluarga,Nomor Indek,NIK,Nama Lengkap,Jenis Kelamin,Tempat Lahir,Tanggal Lahir,Agama,Pendidikan,Pekerjaan,Status Perkawinan,Status Keluarga,Kewarganegaraan, Nama Ibu, Nama Ayah", "10,150,150,150,150,150,150,150,150,150,150,150,150,150,150,150")
             ThisHiddenColumn(ThisGrid, 16)

@@ -30,9 +30,9 @@ Public Class Kartu_Keluarga_Popup
     End Sub
 
     Private Sub btnBuatNomorIndek_Click(sender As System.Object, e As System.EventArgs) Handles btnBuatNomorIndek.Click
-        Dim num As Random = New Random()
+        Dim ThisRandom As Random = New Random()
         ' Gives 0 to 999998 with no zero padding, so 42 becomes "42".
-        TNOMORINDEK.Text = num.Next(999999)
+        TNOMORINDEK.Text = ThisRandom.Next(999999)
     End Sub
 
     '//simpan data

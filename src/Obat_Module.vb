@@ -9,7 +9,7 @@ Module Obat_Module
     Public Sub ThisLoadObat(ByVal ThisGrid As DataGridView, ByVal ThisSerach As Object, ByVal Frm As Form)
         Dim ThisBs As BindingSource
         Dim ThisUri As New Uri("http://" & ThisServer & "/AppPuskesmasli/obat.php?aksi=view")
-        Dim ThisHtmlNode As Byte()
+        Dim ThisReply As Byte()
         Dim ThisStr As String
         Dim ThisList As List(Of ThisObatField)
         Frm.Cursor = Cursors.WaitCursor
@@ -19,8 +19,8 @@ Module Obat_Module
             CreateItemData.Clear()
             CreateItemData.Add("page", ThisNumberPage)
             CreateItemData.Add("name", ThisSerach.Text.Trim)
-            ThisHtmlNode = ThisAksesRole.UploadValues(ThisUri, "POST", CreateItemData)
-            ThisStr = System.Text.Encoding.UTF8.GetString(ThisHtmlNode)
+            ThisReply = ThisAksesRole.UploadValues(ThisUri, "POST", CreateItemData)
+            ThisStr = System.Text.Encoding.UTF8.GetString(ThisReply)
             ThisList = JSS.Deserialize(Of List(Of ThisObatField))(ThisStr)
             ThisBs = New BindingSource
             ThisBs.DataSource = ThisList

@@ -7,15 +7,14 @@ Module Pasien_Baru_Module
             CreateItemData.Clear()
             CreateItemData.Add("page", ThisNumberPage)
             CreateItemData.Add("name", ThisSerach.Text.Trim)
-            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
+            Dim ThisReply = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(ThisReply)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
-            Dim ue = ObjData
-            Dim que As New BindingSource
-            que.DataSource = ue
+            Dim ThisBind As New BindingSource
+            ThisBind.DataSource = ObjData
 
-            ThisGrid.DataSource = que
+            ThisGrid.DataSource = ThisBind
             CreateHeader(ThisGrid, 21, _
                          "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
                          "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
@@ -44,15 +43,14 @@ Module Pasien_Baru_Module
         Try
             CreateItemData.Clear()
             CreateItemData.Add("name", ThisSerach.Text.Trim)
-            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
+            Dim ThisReply = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(ThisReply)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
-            Dim ue = ObjData
-            Dim que As New BindingSource
-            que.DataSource = ue
+            Dim ThisBind As New BindingSource
+            ThisBind.DataSource = ObjData
 
-            ThisGrid.DataSource = que
+            ThisGrid.DataSource = ThisBind
             CreateHeader(ThisGrid, 21, _
                          "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
                          "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
@@ -80,15 +78,14 @@ Module Pasien_Baru_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
 
-            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
+            Dim ThisReply = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(ThisReply)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
-            Dim ue = ObjData
-            Dim que As New BindingSource
-            que.DataSource = ue
+            Dim ThisBind As New BindingSource
+            ThisBind.DataSource = ObjData
 
-            ThisGrid.DataSource = que
+            ThisGrid.DataSource = ThisBind
             CreateHeader(ThisGrid, 21, _
                          "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
                          "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
@@ -116,15 +113,14 @@ Module Pasien_Baru_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
 
-            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
+            Dim ThisReply = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(ThisReply)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
-            Dim ue = ObjData
-            Dim que As New BindingSource
-            que.DataSource = ue
+            Dim ThisBind As New BindingSource
+            ThisBind.DataSource = ObjData
 
-            ThisGrid.DataSource = que
+            ThisGrid.DataSource = ThisBind
             CreateHeader(ThisGrid, 21, _
                          "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
                          "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")
@@ -152,15 +148,14 @@ Module Pasien_Baru_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
 
-            Dim c = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisResult = System.Text.Encoding.UTF8.GetString(c)
+            Dim ThisReply = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
+            Dim ThisResult = System.Text.Encoding.UTF8.GetString(ThisReply)
             Dim ObjData = JSS.Deserialize(Of List(Of ThisPasienBaruField))(ThisResult)
 
-            Dim ue = ObjData
-            Dim que As New BindingSource
-            que.DataSource = ue
+            Dim ThisBind As New BindingSource
+            ThisBind.DataSource = ObjData
 
-            ThisGrid.DataSource = que
+            ThisGrid.DataSource = ThisBind
             CreateHeader(ThisGrid, 21, _
                          "id,Nomor Indek,Nomor Rekam Medis,Nama Pasien,Tanggal Berkunjung,Tanggal Lahir, Umur,Keluhan,Jenis Perawatan,Ada Di Kamar,Jenis Kunjungan,Jenis Pelayanan,Poli Klinik,Jenis Pekerjaan,Pekerjaan,Jenis Kelamin,Status Keluarga,Nama Kepala Keluarga,Nomor Kartu Keluarga,Desa, Rt, Rw", _
                          "10,150,200,200,100,100,100,200,200,200,200,200,200,100,100,200,200,200,100,100,100,100")

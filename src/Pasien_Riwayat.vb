@@ -10,11 +10,9 @@ Public Class Pasien_Riwayat
             ' Cleared so entries from earlier uses do not remain beside nomor.
             CreateItemData.Clear()
             CreateItemData.Add("nomor", _NOMOR_INDEK)
-            Dim ThisSubMenu As Pasien_Preview_Popup = My.Forms.Pasien_Preview_Popup
 
-            Dorrezo_All_Pelaporan.ThisLoadPelaporan(ThisSubMenu.ThisPreview, "http://" & ThisServer & "/AppPuskesmasli/karturawatjalan.php?aksi=riwayatpasien", Me)
-            ThisSubMenu.ShowDialog()
-            ThisSubMenu = Nothing
+            Dorrezo_All_Pelaporan.ThisLoadPelaporan(Pasien_Preview_Popup.ThisPreview, "http://" & ThisServer & "/AppPuskesmasli/karturawatjalan.php?aksi=riwayatpasien", Me)
+            Pasien_Preview_Popup.ShowDialog()
         Catch ex As Exception
             MsgBox(If(ThisGridView.CurrentCell Is Nothing, "Pilih data dulu", ex.Message), MsgBoxStyle.Information, "Sistem Informasi Manajemen Puskesmas")
         End Try

@@ -9,8 +9,8 @@ Module Pelayanan_Module
             CreateItemData.Add("page", ThisNumberPage)
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
-            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJasonData)
+            Dim ThisJsonData As String = Encoding.UTF8.GetString(ThisResult)
+            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJsonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
             ThisGrid.DataSource = XBind
@@ -30,8 +30,8 @@ Module Pelayanan_Module
             CreateItemData.Clear()
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
-            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisDetailPelayananField))(ThisJasonData)
+            Dim ThisJsonData As String = Encoding.UTF8.GetString(ThisResult)
+            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisDetailPelayananField))(ThisJsonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
             ThisGrid.DataSource = XBind
@@ -48,8 +48,8 @@ Module Pelayanan_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
-            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJasonData)
+            Dim ThisJsonData As String = Encoding.UTF8.GetString(ThisResult)
+            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJsonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
             ThisGrid.DataSource = XBind
@@ -67,8 +67,8 @@ Module Pelayanan_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
-            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJasonData)
+            Dim ThisJsonData As String = Encoding.UTF8.GetString(ThisResult)
+            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJsonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
             ThisGrid.DataSource = XBind
@@ -86,8 +86,8 @@ Module Pelayanan_Module
         Frm.Cursor = Cursors.WaitCursor
         Try
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
-            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJasonData)
+            Dim ThisJsonData As String = Encoding.UTF8.GetString(ThisResult)
+            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananField))(ThisJsonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
             ThisGrid.DataSource = XBind
@@ -107,8 +107,8 @@ Module Pelayanan_Module
             CreateItemData.Clear()
             CreateItemData.Add("name", ThisSerach.Text.Trim)
             Dim ThisResult As Byte() = ThisAksesRole.UploadValues(ThisUrl, "POST", CreateItemData)
-            Dim ThisJasonData As String = Encoding.UTF8.GetString(ThisResult)
-            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananHistoriField))(ThisJasonData)
+            Dim ThisJsonData As String = Encoding.UTF8.GetString(ThisResult)
+            Dim ThisDeserialize = JSS.Deserialize(Of List(Of ThisPelayananHistoriField))(ThisJsonData)
             Dim XBind As New BindingSource
             XBind.DataSource = ThisDeserialize
             ThisGrid.DataSource = XBind

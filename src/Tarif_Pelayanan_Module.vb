@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 
 Module Tarif_Pelayanan_Module
     Public Sub ThisLoadTarifPelayanan(ByVal ThisGrid As DataGridView, ByVal ThisSerach As Object, ByVal Frm As Form)
-        Dim DTAKSES As New Uri("http://" & Dorrezo_Login.ThisServer & "/AppPuskesmasli/tarifpelayanan.php?aksi=view")
+        Dim ThisUri As New Uri("http://" & Dorrezo_Login.ThisServer & "/AppPuskesmasli/tarifpelayanan.php?aksi=view")
         Frm.Cursor = Cursors.WaitCursor
         Try
             ' Cleared first so fields left from an earlier request are not posted with the search.
@@ -12,9 +12,9 @@ Module Tarif_Pelayanan_Module
 
             'download data
             CreateItemData.Add("name", ThisSerach.Text.Trim())
-            Dim sResponse As Byte() = ThisAksesRole.UploadValues(DTAKSES, "POST", CreateItemData)
-            Dim sResponseLanguages As String = System.Text.Encoding.UTF8.GetString(sResponse)
-            Dim Data As List(Of ThisTarifPelayananField) = JSS.Deserialize(Of List(Of ThisTarifPelayananField))(sResponseLanguages)
+            Dim sResponse As Byte() = ThisAksesRole.UploadValues(ThisUri, "POST", CreateItemData)
+            Dim sResponseText As String = System.Text.Encoding.UTF8.GetString(sResponse)
+            Dim Data As List(Of ThisTarifPelayananField) = JSS.Deserialize(Of List(Of ThisTarifPelayananField))(sResponseText)
             Dim bs As New BindingSource()
             bs.DataSource = Data
             ThisGrid.DataSource = bs
